@@ -1,0 +1,67 @@
+Partial Class ContratosAct
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblncontrato As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lblcuotasp As System.Windows.Forms.Label
+    Friend WithEvents chkrenueva As System.Windows.Forms.CheckBox
+    Friend WithEvents lblsimbolo As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlfinaliza As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlrenueva As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tleditrecibo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlpdf1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlsend1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DbRecip As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lbllastrecibo As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lto1 As System.Windows.Forms.Label
+    Friend WithEvents lto2 As System.Windows.Forms.Label
+    Friend WithEvents lto3 As System.Windows.Forms.Label
+    Friend WithEvents lto4 As System.Windows.Forms.Label
+    Friend WithEvents lt1 As System.Windows.Forms.Label
+    Friend WithEvents lt3 As System.Windows.Forms.Label
+    Friend WithEvents lt2 As System.Windows.Forms.Label
+    Friend WithEvents lt4 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtsaldorecib As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtdrecib As System.Windows.Forms.TextBox
+    Friend WithEvents tlcancelrecibo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlsaverecibo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblperrecibo As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtpagrecib As System.Windows.Forms.TextBox
+    Friend WithEvents tlpagar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlcopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents tlprint1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ImprimirReciboSeleccionadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImprimirListadoDeRecibosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlexportall As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExportarListadoDeRecibosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpreview As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlmedios As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblselos As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tlkillrecip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lbltasacambioroiginal As System.Windows.Forms.ToolStripLabel
+
+End Class
