@@ -58,7 +58,7 @@ Partial Public Class Bancos
                     ' A non-numeric balance, such as an empty value from a NULL column, counts as
                     ' 0 in both the row and the totals.
                     If IsNumeric(MyData.Rows(i).Item("btotal").ToString) Then
-                        c1 = Math.Round(Reemplazardecimales(MyData.Rows(i).Item("btotal").ToString), decTot)
+                        c1 = Math.Round(CDbl(Reemplazardecimales(MyData.Rows(i).Item("btotal").ToString)), decTot)
                     End If
 
 
@@ -471,7 +471,7 @@ Partial Public Class Bancos
             End If
             sdate1 = DateAdd(DateInterval.Month, -1, MAXDate).ToString
             MAXDate = sdate1
-            lblmoving.Text = Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
+            lblmoving.Text = Strings.Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
 
         ElseIf lug = 1 Then
             ' Moving forward stops once the shown month is the cash-date month, so the view never
@@ -481,13 +481,13 @@ Partial Public Class Bancos
             End If
             sdate1 = DateAdd(DateInterval.Month, 1, MAXDate).ToString
             MAXDate = sdate1
-            lblmoving.Text = Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
+            lblmoving.Text = Strings.Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
         ElseIf lug = 2 Then
             MAXDate = DateAdd(DateInterval.Month, -12, MINDate).ToString
-            lblmoving.Text = Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
+            lblmoving.Text = Strings.Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
         ElseIf lug = 3 Then
             MAXDate = CDate(Main.lblfecaja.Text)
-            lblmoving.Text = Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
+            lblmoving.Text = Strings.Left(Dev_Mes(MAXDate.Month), 3).ToUpper & "-" & MAXDate.Year
         End If
         ' The Tag keeps the shown month as a Date, and each later step counts from it rather than
         ' from the cash date.

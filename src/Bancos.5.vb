@@ -188,7 +188,7 @@ Partial Public Class Bancos
     ''' missing or an exception occurs.
     ''' </summary>
     Private Function llenarEfectivo(ilo As Short) As Boolean
-        If ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) = False Then
+        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then
             Return False
         End If
         Try

@@ -11,8 +11,8 @@ Partial Public Class Bancos
         Label12.Text = modmain.Mone.ToString()
         Label16.Text = modmain.Mone.ToString()
         ' Both labels take the same shared color so the two headers match.
-        lbldatoscuenta.BackColor = modmain.MyColorD3xD
-        Label5.BackColor = modmain.MyColorD3xD
+        lbldatoscuenta.BackColor = modmain.MyColorDordaBex
+        Label5.BackColor = modmain.MyColorDordaBex
         Label25.Text = "Saldo Actual " & modmain.Mone.ToString()
         ' This is read as pixels only when row 0's SizeType is Absolute; under Percent it becomes
         ' a share of the table.

@@ -74,7 +74,7 @@ Partial Public Class Conjuntos
         bfind = Replace(Trim(bfind), ".", "")
         bfind = Replace(bfind, "-", "")
 
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then Exit Function
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Exit Function
 
         MyData = New DataTable
         MyCommand.Connection = CoN

@@ -217,7 +217,7 @@ Partial Public Class Conjuntos
         db1.Columns(3).Width = 60
 
 
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then Exit Sub
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Exit Sub
         Try
             MyData = New DataTable
             MyCommand.Connection = CoN

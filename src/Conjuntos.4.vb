@@ -201,7 +201,7 @@ Partial Public Class Conjuntos
                     ' Each account total is rounded to decTot decimals before summing. With decTot
                     ' 2, 10.456 and 20.123 give 10.46 + 20.12 = 30.58. Text that IsNumeric rejects
                     ' adds 0.
-                    If IsNumeric(MyData.Rows(h)("btotal").ToString) = True Then VMonto = Math.Round(Reemplazardecimales(MyData.Rows(h)("btotal").ToString), decTot)
+                    If IsNumeric(MyData.Rows(h)("btotal").ToString) = True Then VMonto = Math.Round(CDbl(Reemplazardecimales(MyData.Rows(h)("btotal").ToString)), decTot)
                     vMoneT = vMoneT + VMonto
                 Next
                 ' The bank total is always shown with two decimals, whatever decTot is.

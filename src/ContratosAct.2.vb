@@ -55,7 +55,7 @@ Partial Public Class ContratosAct
 
         ' Single quotes are stripped because dinu is inserted inside a quoted LIKE pattern.
         dinu = Replace(dinu, "'", "")
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Exit Sub
         End If
 
@@ -268,7 +268,7 @@ Partial Public Class ContratosAct
         bfind = Replace(Trim(bfind), ".", "")
         bfind = Replace(bfind, "-", "")
 
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Exit Function
         End If
 

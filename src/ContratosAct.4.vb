@@ -138,7 +138,7 @@ Partial Public Class ContratosAct
                     If tabtasa > 0 Then
                         tabv = tabt / tabtasa
                     End If
-                    DbRecip.Rows.Add(MyData.Rows(k).Item("hcontrato").ToString, MyData.Rows(k).Item("hcuota").ToString.ToUpper, MyData.Rows(k).Item("hdata").ToString.ToUpper, My_Formati(tabt, decTot, 1), My_Formati(tabp, decTot, 1), My_Formati(taba, decTot, 1), MyData.Rows(k).Item("hdetallepag").ToString.ToUpper, MyData.Rows(k).Item("hfechapag").ToString.ToUpper, DevMedioPagoSTR(Val(MyData.Rows(k).Item("hformapag").ToString)), My_Formati(tabtasa, decTot, 1), My_Formati(tabv, decTot, 1))
+                    DbRecip.Rows.Add(MyData.Rows(k).Item("hcontrato").ToString, MyData.Rows(k).Item("hcuota").ToString.ToUpper, MyData.Rows(k).Item("hdata").ToString.ToUpper, My_Formati(tabt, decTot, 1), My_Formati(tabp, decTot, 1), My_Formati(taba, decTot, 1), MyData.Rows(k).Item("hdetallepag").ToString.ToUpper, MyData.Rows(k).Item("hfechapag").ToString.ToUpper, amores.DevMedioPagoSTR(Val(MyData.Rows(k).Item("hformapag").ToString)), My_Formati(tabtasa, decTot, 1), My_Formati(tabv, decTot, 1))
                 Next
                 lto1.Text = DbRecip.RowCount
             End If

@@ -342,8 +342,8 @@ Public Class Inquilinos
     End Sub
 
     Private Sub Inquilinos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Label17.BackColor = MyColorD3xD
-        Label113.BackColor = MyColorD3xD
+        Label17.BackColor = MyColorDordaBex
+        Label113.BackColor = MyColorDordaBex
         Me.Location = New Point(2, 2)
     End Sub
 

@@ -296,9 +296,9 @@ Public Class PagoCtrl
     End Sub
 
     Private Sub PagoCtrl_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        LBLTIPO.BackColor = MyColorD3xD
-        lblpgo.BackColor = MyColorD3xD
-        Label14.BackColor = MyColorD3xD
+        LBLTIPO.BackColor = MyColorDordaBex
+        lblpgo.BackColor = MyColorDordaBex
+        Label14.BackColor = MyColorDordaBex
         RellenarBotonesText()
         Label7.Text = Mone1.ToString
         Label11.Text = Mone1.ToString

@@ -358,7 +358,7 @@ zas:    If e.KeyChar = Chr(13) Then txtdetalles.Focus()
                 ' The result has the form idpropi-owner (unit id). The owner is cut to 20
                 ' characters and the unit name to 5. For example, 7, "OWNER NAME", "Torre Norte"
                 ' and "3B" give "7-OWNER NAME (Torre 3B)". When no row matches, the result is "".
-                rnf = Val(MyData.Rows(0).Item("idpropi").ToString) & "-" & Left(MyData.Rows(0).Item("inombrepropi").ToString, 20) & " (" & Left(MyData.Rows(0).Item("inombreinm").ToString, 5) & " " & MyData.Rows(0).Item("identificador").ToString & ")"
+                rnf = Val(MyData.Rows(0).Item("idpropi").ToString) & "-" & Strings.Left(MyData.Rows(0).Item("inombrepropi").ToString, 20) & " (" & Strings.Left(MyData.Rows(0).Item("inombreinm").ToString, 5) & " " & MyData.Rows(0).Item("identificador").ToString & ")"
                 CN_Close(CoN)
             End If
             Return rnf

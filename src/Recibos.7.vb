@@ -191,7 +191,7 @@ Partial Public Class Recibos
     ''' </summary>
     Friend Function GetEmailPropietario(bfind As Integer) As String
 
-        If ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) = False Then
+        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then
             Return ""
         End If
         ' A new table keeps rows from an earlier query out of this result.
@@ -243,7 +243,7 @@ Partial Public Class Recibos
             bfind = Replace(Trim(CStr(bfind)), ".", "")
             bfind = Replace(CStr(bfind), "-", "")
 
-            If ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) = False Then
+            If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then
                 Return False
             End If
 

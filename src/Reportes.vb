@@ -9,7 +9,7 @@ Public Class Reportes
     End Sub
 
     Private Sub Reportes1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        lbltitulo.BackColor = MyColorD3xD
+        lbltitulo.BackColor = MyColorDordaBex
         lbltitulo.Text = "Selección de Reportes Historicos"
         LvReportes.Items.Clear()
         date1.Text = Main.lblfecaja.Text

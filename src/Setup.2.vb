@@ -56,7 +56,7 @@ Partial Public Class Setup
 
     End Sub
     Private Sub TraerCorrelativos()
-        If ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) = False Then Return
+        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then Return
 
 
         MyData = New DataTable
@@ -175,7 +175,7 @@ Partial Public Class Setup
 
 
     Private Sub CARGARSETUP()
-        If ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) = False Then Return
+        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then Return
 
 
         MyData = New DataTable
@@ -315,7 +315,7 @@ Partial Public Class Setup
 
             ' A leading "%" marks a stored value that has to go through DesEncriptarCadena. The
             ' marker is stripped before decrypting.
-            Dim InitAvt As String = Left(MyData.Rows(0)!hregistro.ToString, 1)
+            Dim InitAvt As String = Strings.Left(MyData.Rows(0)!hregistro.ToString, 1)
             If InitAvt = "%" Then
                 Dim CloseAvt As String
                 CloseAvt = MyData.Rows(0)!hregistro.ToString.Remove(0, 1)

@@ -56,7 +56,7 @@ Public Class TasaChange
     End Sub
 
     Private Sub TasaChange_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label17.BackColor = MyColorD3xD
+        Label17.BackColor = MyColorDordaBex
         Label35.Text = Mone1.ToString
         Label2.Text = Mone2.ToString
         Label1.Text = Mone.ToString

@@ -69,7 +69,7 @@ Partial Public Class gastos
     ''' </summary>
     Friend Function ListadodeCuentas()
 
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Return False
         End If
 

@@ -318,8 +318,8 @@ Partial Module modmain
                 MsgBox("Acceso denegado a este usuario", vbInformation, "Usuario no Autorizado")
                 Return Nothing
             End If
-            muebles.MdiParent = Main
-            muebles.Show()
+            invent.MdiParent = Main
+            invent.Show()
         ElseIf CodEA = 103 Then
             DetermPross = "Cambiar valor de tasa de cambio otras monedas"
             If Not ValidarPrivilegios(CodEA) Then

@@ -160,7 +160,7 @@ Partial Module modmain
         Legaliza = False
         If Ltrue Then Legaliza = True
         If Not Legaliza Then
-            ' LdemoX 1 and 2 still allow the function. Any other value shows RperoMain as a modal
+            ' LdemoX 1 and 2 still allow the function. Any other value shows roperos as a modal
             ' dialog and returns False.
             If LdemoX = 1 Then
                 MsgBox("¡Versión Demostrativa del producto por 30 días!", MsgBoxStyle.Exclamation, "Licencia en modo Demostrativo")
@@ -170,7 +170,7 @@ Partial Module modmain
                 Legaliza = True
             Else
                 MsgBox("¡Función No disponible hasta activar el Programa!", MsgBoxStyle.Exclamation, "Licencia en modo Demostrativo")
-                RperoMain.ShowDialog()
+                roperos.ShowDialog()
                 Legaliza = False
             End If
         End If
@@ -288,7 +288,7 @@ Partial Module modmain
         ' Returns False on an empty key, a failed connection or no matching row.
         If bfind = "" Then Return False
         Dim bclave As String = MySqlHelper.EscapeString(bfind)
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then Exit Function
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Exit Function
         MyData = New DataTable
         MyCommand.Connection = CoN
         If GI = 0 Then
@@ -337,7 +337,7 @@ Partial Module modmain
     Friend Function Saldo_Proveedores(ByVal bfind As String, ByVal por_monto As Double, ByVal chr1 As Char, Optional ByVal GI As Short = 0) As Boolean
         If bfind = "" Then Return False
         Dim bclave As String = MySqlHelper.EscapeString(bfind)
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then Exit Function
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Exit Function
         MyData = New DataTable
         MyCommand.Connection = CoN
         If GI = 0 Then

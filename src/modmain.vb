@@ -103,7 +103,7 @@ Partial Module modmain
     ''' failure.
     ''' </summary>
     Public Function QuitarVerificarVerDB() As Boolean
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Return False
         End If
         MyData = New DataTable
@@ -154,8 +154,8 @@ Partial Module modmain
         iCSB = New MySqlConnectionStringBuilder
         iCSB.Server = Ser_localHost
         iCSB.Database = DBGlobal
-        iCSB.UserID = UserDordaBexRoot
-        iCSB.Password = PassDordaBexRoot
+        iCSB.UserID = UserD3xDRoot
+        iCSB.Password = PassD3xDRoot
         ' The timeout is in seconds.
         iCSB.ConnectionTimeout = 240 ' 4 Minutos
         With iCSB
@@ -225,7 +225,7 @@ Again:
     ''' Loads the hdecov=10 settings row into the global company, currency and print settings.
     ''' </summary>
     Public Function CargarSetupValues() As Boolean
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Return False
         End If
         Try
@@ -310,7 +310,7 @@ Again:
     ''' Refreshes only the two exchange rates. Any failure is silent and keeps the old rates.
     ''' </summary>
     Public Sub ReCargarTasasdeCambio()
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Exit Sub
         End If
         Try
@@ -383,7 +383,7 @@ Again:
     ''' Loads the first complex into the current-complex globals.
     ''' </summary>
     Friend Function CheckListConjuntosAll() As Integer
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then
             Return 0
         End If
         Try

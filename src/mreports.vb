@@ -236,7 +236,7 @@ Public Class mreports
 
     Private Sub Lreports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The title colour comes from modmain and replaces the designer colour on every load.
-        lbltitulor.BackColor = modmain.MyColorD3xD
+        lbltitulor.BackColor = modmain.MyColorDordaBex
         ' lblmor starts as "Sin Reporte", so rows are coloured unless a caller empties it.
         If lblmor.Text <> "" Then
             ColorFilas(dbh, Color.Beige)

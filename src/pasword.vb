@@ -64,8 +64,8 @@ Public Class pasword
         With conString
             .Server = Ser_localHost
             .Database = DBGlobal
-            .UserID = UserDordaBexRoot
-            .Password = PassDordaBexRoot
+            .UserID = UserD3xDRoot
+            .Password = PassD3xDRoot
             .ConnectionTimeout = 240
         End With
         cmbuser.Items.Clear()

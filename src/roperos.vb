@@ -182,7 +182,7 @@ Partial Public Class roperos
         txtrif.Text = Replace(Trim(txtrif.Text.ToUpper), ".", "")
         txtrif.Text = Replace(Trim(txtrif.Text.ToUpper), "-", "")
         If RadioButton2.Checked Then
-            If lDemo Then
+            If LdemoX = 1 Then
                 MsgBox("¡Ya estamos en modo DEMO!", vbExclamation, "Producto en DEMO")
                 Exit Sub
             End If

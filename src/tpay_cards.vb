@@ -8,7 +8,7 @@ Public Class tpay_cards
     Dim Maintasab As Double = Vmone2
 
     Private Sub Transdep_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Label17.BackColor = MyColorD3xD
+        Label17.BackColor = MyColorDordaBex
         cmbmoneda.Items.Clear()
         cmbmoneda.Items.Add(Mone.ToString)
         cmbmoneda.Items.Add(Mone1.ToString)

@@ -13,7 +13,7 @@ Public Class tpay_cheque
     Private Sub chpago_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label35.Text = "Monto en " & Mone.ToString
         Label2.Text = "Total Cheques " & Mone.ToString
-        Label3.BackColor = MyColorD3xD
+        Label3.BackColor = MyColorDordaBex
     End Sub
     ''' <summary>
     ''' ikey selects the mode: 0 is a client payment, 1 a supplier payment, 2 a collection. ilo is

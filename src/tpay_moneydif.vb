@@ -7,7 +7,7 @@ Public Class tpay_moneydif
 	Dim AquienLlamo As Short
 	Dim nmonechan As Short
 	Private Sub Transdep_Load(sender As Object, e As EventArgs) Handles Me.Load
-		Label17.BackColor = MyColorD3xD
+		Label17.BackColor = MyColorDordaBex
 		Label3.Text = (Mone.ToString)
 		Label35.Text = ("Total por cambio " & Mone.ToString)
 		Label2.Text = ("Total Especial " & Mone.ToString)

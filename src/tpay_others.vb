@@ -183,7 +183,7 @@ Public Class tpay_others
         ct = slo : ct.Items.Clear()
         ' Returns False when there is no connection, no rows or a query error. Every path after
         ' connecting closes CoN.
-        If Not ConectaLe(Ser_localHost, UserDordaBexRoot, PassDordaBexRoot, DBGlobal) Then Return False   'Conexión al Server
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return False   'Conexión al Server
         MyData = New DataTable
         MyCommand.Connection = CoN
         MyCommand.CommandText = "select bid,bcuenta,bbanco,bmoneid,instru1,instru2,instru3,instru4 from banco where bidcjto=@bidcjto;"
