@@ -9,7 +9,11 @@ consola=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.
 export MONO_IOMAP=all LANG=es_ES.UTF-8
 salida=$(mktemp)
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$consola" "$raiz/tests/bin/Debug/net48/Condominios.Tests.dll" -noshadow "$@" 2>&1 | tee "$salida"
+if [ -n "$DISPLAY" ]; then
+  mono "$consola" "$raiz/tests/bin/Debug/net48/Condominios.Tests.dll" -noshadow "$@" 2>&1 | tee "$salida"
+else
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$consola" "$raiz/tests/bin/Debug/net48/Condominios.Tests.dll" -noshadow "$@" 2>&1 | tee "$salida"
+fi
 set -e
 linea=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$salida" | tail -1)
 rm -f "$salida"
