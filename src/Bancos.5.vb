@@ -52,7 +52,7 @@ Partial Public Class Bancos
     End Sub
 #End Region
 
-    Private Sub Bancos_Shown(sender As Object, e As EventArgs)
+    Private Sub Bancos_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         db1.Focus()
     End Sub
 

@@ -5,7 +5,7 @@ Partial Public Class Bancos
     ''' Sets the currency captions and colors, fills the currency picker, then lists the banks. If
     ''' Mone, Mone1 or Mone2 is Nothing, its ToString call throws and nothing after it runs.
     ''' </summary>
-    Private Sub Bancos_Load(sender As Object, e As EventArgs)
+    Private Sub Bancos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label13.Text = modmain.Mone1.ToString()
         Label10.Text = modmain.Mone2.ToString()
         Label12.Text = modmain.Mone.ToString()

@@ -18,8 +18,8 @@ Public Class pasword
 
         If ingresoOK Then
             Me.Close()
-            Me.Dispose()
             Seguridad(Val(Me.Tag), lblpasw.Tag)
+            Me.Dispose()
         Else
             lblpasw.Text = "Usuario o Clave Incorrecta"
             txtpasword.Text = ""
