@@ -22,7 +22,7 @@ Partial Public Class Bancos
                 ' BuscarConcilia reads the same positions. The balance is written as 0 because
                 ' loading recomputes it with Sumasaldos.
                 PrintLine(1, "{" & db2.Item(0, fi).Value & vbTab & db2.Item(1, fi).Value & vbTab & db2.Item(2, fi).Value &
-                          vbTab & Montobs & vbTab & db2.Item(5, fi).Value & vbTab & 0 & vbTab & Strings.Left(cmbfrom.Text, 5))
+                          vbTab & Montobs & vbTab & db2.Item(5, fi).Value & vbTab & 0 & vbTab & db2.Item(7, fi).Value)
             Next
             FileClose(1)
             Return True

@@ -107,7 +107,7 @@ Public Class OpcionPrint
         Dim font As New Font("Arial", 8, FontStyle.Bold)
         Dim ypos As Single = ev.MarginBounds.Top - 70
         Dim xpos As Single = 20
-        Dim stringFormat As New System.Drawing.StringFormat()
+        Dim stringFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
         Dim stringFormat0 As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
         Dim stringFormat1 As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
         stringFormat0.Alignment = StringAlignment.Center
