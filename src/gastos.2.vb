@@ -50,7 +50,7 @@ Partial Public Class gastos
         cmbtipodoc.Items.Add("Nota de Crédito")
         cmbtipodoc.Items.Add("Nota de Débito")
         cmbtipodoc.Items.Add("Recibo")
-        cmbtipodoc.Items.Add("Otro Documento")
+        cmbtipodoc.Items.Add("Otros")
 
         cmbcaracteristicas.Items.Clear()
         cmbcaracteristicas.Items.Add("Forma Libre")
