@@ -208,7 +208,6 @@ Partial Class Main
         '
         'InventarioDeMueblesYEquiposToolStripMenuItem
         '
-        Me.InventarioDeMueblesYEquiposToolStripMenuItem.Enabled = False
         Me.InventarioDeMueblesYEquiposToolStripMenuItem.Name = "InventarioDeMueblesYEquiposToolStripMenuItem"
         Me.InventarioDeMueblesYEquiposToolStripMenuItem.Size = New System.Drawing.Size(245, 22)
         Me.InventarioDeMueblesYEquiposToolStripMenuItem.Text = "Inventario de Muebles y Equipos"

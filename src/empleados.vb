@@ -51,6 +51,7 @@ Public Class empleados
             For Each r As DataRow In tabla.Rows
                 db1.Rows.Add(r("emrif"), r("emnombre"), r("emcargo"), My_Formati(CDbl(r("emdeudaactual")), decTot, 1))
             Next
+            If tabla.Rows.Count > 0 Then FindEmploy(db1.Rows(0).Cells(0).Value.ToString)
         Catch ex As Exception
             CN_Close(CoN)
         End Try
@@ -109,7 +110,7 @@ Public Class empleados
 
     Private Sub db1_SelectionChanged(sender As Object, e As EventArgs) Handles db1.SelectionChanged
         If db1.CurrentRow Is Nothing OrElse Toacc <> 0 Then Exit Sub
-        FindEmploy(db1.CurrentRow.Cells(0).Value.ToString)
+        If CStr(db1.CurrentRow.Cells(0).Value) <> "" Then FindEmploy(CStr(db1.CurrentRow.Cells(0).Value))
     End Sub
 
     Private Sub cmdnew_Click(sender As Object, e As EventArgs) Handles cmdnew.Click

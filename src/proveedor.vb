@@ -54,7 +54,9 @@ Public Class proveedor
             For Each r As DataRow In tabla.Rows
                 db1.Rows.Add(r("sproid"), r("srif"), r("snombre"), r("stelefono"), My_Formati(CDbl(r("ssaldoa")), decTot, 1))
             Next
-            Return tabla.Rows.Count > 0
+            If tabla.Rows.Count = 0 Then Return False
+            FindProveedor(Val(db1.Rows(0).Cells(0).Value))
+            Return True
         Catch ex As Exception
             CN_Close(CoN)
             Return False
