@@ -108,6 +108,17 @@ Public Class empleados
         End Try
     End Function
 
+    ''' <summary>
+    ''' Vuelve a listar y deja elegido (en la lista y en la ficha) el empleado de ese RIF.
+    ''' </summary>
+    Private Sub ListarYElegir(ByVal rif As String)
+        ListarEmpleados()
+        For Each r As DataGridViewRow In db1.Rows
+            If CStr(r.Cells(0).Value) = rif Then db1.CurrentCell = r.Cells(0)
+        Next
+        FindEmploy(rif)
+    End Sub
+
     Private Sub db1_SelectionChanged(sender As Object, e As EventArgs) Handles db1.SelectionChanged
         If db1.CurrentRow Is Nothing OrElse Toacc <> 0 Then Exit Sub
         If CStr(db1.CurrentRow.Cells(0).Value) <> "" Then FindEmploy(CStr(db1.CurrentRow.Cells(0).Value))
@@ -156,9 +167,7 @@ Public Class empleados
         End If
         Toacc = 0
         Bloquear(True)
-        Dim rif As String = txtrif.Text
-        ListarEmpleados()
-        FindEmploy(rif)
+        ListarYElegir(txtrif.Text)
     End Sub
 
     Private Sub cmdcancel_Click(sender As Object, e As EventArgs) Handles cmdcancel.Click
@@ -182,17 +191,13 @@ Public Class empleados
     Private Sub cmdprestamo_Click(sender As Object, e As EventArgs) Handles cmdprestamo.Click
         If txtrif.Text = "" Then Exit Sub
         PreparaCtrlPagoCobro(9, 1, CDbl(txtsueldo.Text), "PRESTAMO A EMPLEADO", "", txtrif.Text, Main.lblfecaja.Text, 0, CDbl(lbldeuda.Text), 0, False, 0, IdCjtoActual, "Préstamo a " & txtnombre.Text)
-        Dim rif As String = txtrif.Text
-        ListarEmpleados()
-        FindEmploy(rif)
+        ListarYElegir(txtrif.Text)
     End Sub
 
     Private Sub cmdabono_Click(sender As Object, e As EventArgs) Handles cmdabono.Click
         If txtrif.Text = "" OrElse CDbl(lbldeuda.Text) = 0 Then Exit Sub
         PreparaCtrlPagoCobro(10, 1, CDbl(lbldeuda.Text), "ABONO A DEUDA EMPLEADO", "", txtrif.Text, Main.lblfecaja.Text, 0, CDbl(lbldeuda.Text), 0, False, 0, IdCjtoActual, "")
-        Dim rif As String = txtrif.Text
-        ListarEmpleados()
-        FindEmploy(rif)
+        ListarYElegir(txtrif.Text)
     End Sub
 
     Private Sub cmdexit_Click(sender As Object, e As EventArgs) Handles cmdexit.Click
