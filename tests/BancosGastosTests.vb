@@ -140,7 +140,7 @@ Public Class BancosGastosTests
         EnDialogo(Of proveedor)(Sub() g.btnprovee.PerformClick(), Sub(p) p.cmdelegir.PerformClick())
         Assert.Equal("FERRETERIA CENTRAL", g.txtprov.Text)
         Assert.Equal(Valor("SELECT sproid FROM proveedores"), g.txtidprov.Text)
-        g.cmbtipodoc.Text = "Otros"
+        g.cmbtipodoc.SelectedItem = "Otros"
         g.txtnumfac.Text = "77"
         g.cmbgastos.SelectedIndex = 0
         g.txtdescribo.Text = "Bombillos"
