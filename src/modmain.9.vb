@@ -105,9 +105,10 @@ Partial Module modmain
         Try
             If carpeta = "" Then carpeta = RutaBackup.ToString
             My.Computer.FileSystem.CreateDirectory(carpeta)
-            Dim archivo As String = IO.Path.Combine(carpeta, ReemP(rif) & "_" & basedatos & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".sql")
+            ' mysqldump es un programa aparte: recibe las rutas con el separador del sistema.
+            Dim archivo As String = IO.Path.Combine(carpeta, ReemP(rif) & "_" & basedatos & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".sql").Replace("\"c, IO.Path.DirectorySeparatorChar)
             Dim programa As String = "mysqldump"
-            If RutaMysqlS.ToString.Trim("\"c, "/"c) <> "" Then programa = IO.Path.Combine(RutaMysqlS.ToString, programa)
+            If RutaMysqlS.ToString.Trim("\"c, "/"c) <> "" Then programa = IO.Path.Combine(RutaMysqlS.ToString, programa).Replace("\"c, IO.Path.DirectorySeparatorChar)
             Dim info As New ProcessStartInfo(programa, "--host=" & Ser_localHost & " --user=" & UserD3xDRoot & " --result-file=""" & archivo & """ " & basedatos)
             info.UseShellExecute = False
             info.CreateNoWindow = True
