@@ -5,11 +5,11 @@ Partial Public Class Setup
 
     Public WithEvents chkssl As System.Windows.Forms.CheckBox
 
-    Private Sub Setup_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Setup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         MyBase.Dispose()
 
     End Sub
-    Private Sub Setup_Load(sender As Object, e As EventArgs)
+    Private Sub Setup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Label86.BackColor = MyColorDordaBex
         Label16.BackColor = MyColorDordaBex

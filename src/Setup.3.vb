@@ -15,10 +15,10 @@ Partial Public Class Setup
             End If
         End If
         ' The country must be chosen because hintg is saved from lblidcountry, which only a
-        ' country lookup fills. The form switches to the fourth tab.
+        ' country lookup fills. The form switches to the Formatos tab, where the country box is.
         If cmbcountry.Text = "" Then
             MsgBox("¡Debe escoger el nombre de Pais!", MsgBoxStyle.Exclamation, "Nombre del Pais")
-            tab1.SelectTab(3)
+            tab1.SelectTab(2)
             Exit Sub
         End If
 
