@@ -33,20 +33,20 @@ Public Class Prod_listados
 
     ''' <summary>
     ''' Datos de cada país de ListaPaisesbyID, en el mismo orden: código, impuesto, identificación,
-    ''' moneda corta y larga, formato de fecha y de montos, decimales con punto.
+    ''' símbolo corto y largo (código) de la moneda, formato de fecha y de montos, decimales con punto.
     ''' </summary>
     Private Shared ReadOnly DatosPaises()() As String = {
-        New String() {"032", "IVA", "CUIT", "$", "Peso Argentino", "dd/MM/yyyy", "1500,15", "0"},
-        New String() {"152", "IVA", "RUT", "$", "Peso Chileno", "dd/MM/yyyy", "1500,15", "0"},
-        New String() {"170", "IVA", "NIT", "$", "Peso Colombiano", "dd/MM/yyyy", "1500,15", "0"},
-        New String() {"188", "IVA", "CED", "₡", "Colón Costarricense", "dd/MM/yyyy", "1500,15", "0"},
-        New String() {"218", "IVA", "RUC", "$", "Dólar Estadounidense", "dd/MM/yyyy", "1500.15", "1"},
-        New String() {"840", "TAX", "EIN", "$", "US Dollar", "MM/dd/yyyy", "1500.15", "1"},
-        New String() {"484", "IVA", "RFC", "$", "Peso Mexicano", "dd/MM/yyyy", "1500.15", "1"},
-        New String() {"591", "ITBMS", "RUC", "B/.", "Balboa", "dd/MM/yyyy", "1500.15", "1"},
-        New String() {"604", "IGV", "RUC", "S/", "Sol", "dd/MM/yyyy", "1500.15", "1"},
-        New String() {"862", "IVA", "RIF", "Bs.", "Bolívar", "dd/MM/yyyy", "1500,15", "0"},
-        New String() {"214", "ITBIS", "RNC", "RD$", "Peso Dominicano", "dd/MM/yyyy", "1500.15", "1"}}
+        New String() {"032", "IVA", "CUIT", "$", "ARS", "dd/MM/yyyy", "1500,15", "0"},
+        New String() {"152", "IVA", "RUT", "$", "CLP", "dd/MM/yyyy", "1500,15", "0"},
+        New String() {"170", "IVA", "NIT", "$", "COP", "dd/MM/yyyy", "1500,15", "0"},
+        New String() {"188", "IVA", "CED", "₡", "CRC", "dd/MM/yyyy", "1500,15", "0"},
+        New String() {"218", "IVA", "RUC", "$", "USD", "dd/MM/yyyy", "1500.15", "1"},
+        New String() {"840", "TAX", "EIN", "$", "USD", "MM/dd/yyyy", "1500.15", "1"},
+        New String() {"484", "IVA", "RFC", "$", "MXN", "dd/MM/yyyy", "1500.15", "1"},
+        New String() {"591", "ITBMS", "RUC", "B/.", "PAB", "dd/MM/yyyy", "1500.15", "1"},
+        New String() {"604", "IGV", "RUC", "S/", "PEN", "dd/MM/yyyy", "1500.15", "1"},
+        New String() {"862", "IVA", "RIF", "Bs.", "VES", "dd/MM/yyyy", "1500,15", "0"},
+        New String() {"214", "ITBIS", "RNC", "RD$", "DOP", "dd/MM/yyyy", "1500.15", "1"}}
 
     Friend Sub Country_list_integred(ByVal lista As Object)
         lista.Items.Clear()
