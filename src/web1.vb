@@ -1,7 +1,6 @@
-' ESQUELETO PROVISIONAL: se reemplaza por el formulario real.
 Public Class web1
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents wbro1 As New WebBrowser
-    Friend WithEvents ToolStrip1 As New ToolStrip
-    Friend WithEvents tlt1 As New ToolStripTextBox
+
+    Private Sub web1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        Me.Dispose()
+    End Sub
 End Class
