@@ -62,7 +62,7 @@ Public Class Correo
         If UBound(campos) >= 4 Then campos(4) = EncriptarCadena(campos(4))
         Try
             My.Computer.FileSystem.CreateDirectory(RutaMain.ToString & EmpFolder & "Data\")
-            My.Computer.FileSystem.WriteAllText(ArchivoCorreo, Join(campos, "|"), False)
+            My.Computer.FileSystem.WriteAllText(ArchivoCorreo, Join(campos, "|"), False, New UTF8Encoding(False))
             Return True
         Catch ex As Exception
             Return False
@@ -119,6 +119,7 @@ Public Class Correo
         Dim conf() As String = Split(Open_Correo(), "|")
         If UBound(conf) < 6 Then Exit Sub
         Try
+            My.Computer.FileSystem.CreateDirectory(carpeta)
             My.Computer.FileSystem.WriteAllText(carpeta & "conf_correo.php",
                 "<?php" & vbLf &
                 "$smtp_servidor = '" & conf(1) & "';" & vbLf &
@@ -127,7 +128,7 @@ Public Class Correo
                 "$smtp_ssl = " & Val(conf(6)) & ";" & vbLf &
                 "$correo_destino = '" & conf(5) & "';" & vbLf &
                 "$empresa_html = '" & Replace(Replace(html, "\", "\\"), "'", "\'") & "';" & vbLf &
-                "?>" & vbLf, False)
+                "?>" & vbLf, False, New UTF8Encoding(False))
         Catch ex As Exception
         End Try
     End Sub
