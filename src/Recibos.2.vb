@@ -1,7 +1,7 @@
 Partial Public Class Recibos
     Inherits System.Windows.Forms.Form
 
-    Private Sub Recibos_Load(sender As Object, e As System.EventArgs)
+    Private Sub Recibos_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Location = New Point(2, 2)
         lblmonth.Text = ""
         lblstatus.Text = ""

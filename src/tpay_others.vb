@@ -476,7 +476,7 @@ Public Class tpay_others
             ' An amount of zero or less is ignored without a message.
             If txtc1.Text <= 0 Then Exit Sub
             'revisamos si es deposito y que se haya seleccionado una cuenta
-            If cmbmedio.Text = "Deposito en Cuenta" Or cmbmedio.Text = "Transferencia a Cuenta" Then
+            If cmbmedio.Text = "Deposito" Or cmbmedio.Text = "Transferencia" Then
                 If cmbcuenta1.Text = "" Then
                     MsgBox("¡Debe seleccionar la cuenta donde se realizó el abono!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Cuenta Incorrecta") : Exit Sub
                 End If
