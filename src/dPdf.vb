@@ -13,6 +13,7 @@ Public Class dPdf
         ' Margins are zero because every element is placed at absolute coordinates.
         Dim doc As New Document(PageSize.A4, 0, 0, 0, 0)
         Dim writer As PdfWriter
+        Dim salida As IO.FileStream = Nothing
         Dim directCb As PdfContentByte
         Dim bf_helvetica, bf_helvetica_bold, bf_helvetica_bold_Titulos As BaseFont
         Dim px, py As Integer
@@ -21,7 +22,8 @@ Public Class dPdf
 
         Try
             ' FileMode.Create overwrites an existing receipt with the same name.
-            writer = PdfWriter.GetInstance(doc, New IO.FileStream(NombreArchivo, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None))
+            salida = New IO.FileStream(NombreArchivo, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
+            writer = PdfWriter.GetInstance(doc, salida)
             doc.Open()
             directCb = writer.DirectContent
             doc.NewPage()
@@ -403,15 +405,17 @@ Public Class dPdf
             ' Buffered content is flushed before Close finalizes the file.
             writer.Flush()
             doc.Close()
+            salida.Close()
 
             PDFRecibos = True
 
         Catch ex As Exception
-            ' Closing the document first closes the writer and its stream. The file was opened
-            ' with FileShare.None, so it cannot be deleted while still open. A failed delete is
+            ' The writer does not close the file stream, so it is closed after the document. The
+            ' file was opened with FileShare.None, so it cannot be deleted while still open. A failed delete is
             ' ignored and the caller only sees False.
             If IO.File.Exists(NombreArchivo) Then
                 If doc.IsOpen Then doc.Close()
+                If salida IsNot Nothing Then salida.Close()
                 Try
                     IO.File.Delete(NombreArchivo)
                 Catch exx As Exception
@@ -439,12 +443,14 @@ Public Class dPdf
     Friend Function PDFReciboPublicity(ByVal NombreArchivo As String, ByVal T_titulo As String, ByVal T_mensaje As String, ByVal Lamoneda As String, ByVal Latasicambio As Double) As Boolean
         Dim doc As New Document(PageSize.A4, 0, 0, 0, 0)
         Dim writer As PdfWriter
+        Dim salida As IO.FileStream = Nothing
         Dim directCb As PdfContentByte
         Dim bf_helvetica, bf_helvetica_bold, bf_helvetica_bold_Titulos As BaseFont
         Dim px, py As Integer
         Dim p2 As Integer = 1
         Try
-            writer = PdfWriter.GetInstance(doc, New IO.FileStream(NombreArchivo, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None))
+            salida = New IO.FileStream(NombreArchivo, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
+            writer = PdfWriter.GetInstance(doc, salida)
             doc.Open()
             directCb = writer.DirectContent
 
@@ -618,12 +624,14 @@ Public Class dPdf
 
             writer.Flush()
             doc.Close()
+            salida.Close()
 
             PDFReciboPublicity = True
 
         Catch ex As Exception
             If IO.File.Exists(NombreArchivo) Then
                 If doc.IsOpen Then doc.Close()
+                If salida IsNot Nothing Then salida.Close()
                 Try
                     IO.File.Delete(NombreArchivo)
                 Catch exx As Exception
