@@ -51,7 +51,6 @@ Partial Class model
         '
         Me.db1.AllowUserToAddRows = False
         Me.db1.AllowUserToDeleteRows = False
-        Me.db1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.db1.Location = New System.Drawing.Point(12, 42)
         Me.db1.MultiSelect = False
         Me.db1.Name = "db1"

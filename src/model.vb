@@ -39,6 +39,7 @@ Public Class model
             db1.DataSource = lista
             db1.Columns("tiid").Visible = False
             db1.Columns("tidesc").HeaderText = "Concepto"
+            db1.Columns("tidesc").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         Catch ex As Exception
             CN_Close(CoN)
         End Try
