@@ -17,9 +17,11 @@ Public Class pasword
         ingresoOK = IngresoSafeKeyPass(myuser, txtpasword.Text)
 
         If ingresoOK Then
+            ' The option runs while this dialog is still open: closed and disposed first, a message
+            ' or dialog it shows would leave this modal loop running under Mono.
+            Seguridad(Val(Me.Tag), lblpasw.Tag)
             Me.Close()
             Me.Dispose()
-            Seguridad(Val(Me.Tag), lblpasw.Tag)
         Else
             lblpasw.Text = "Usuario o Clave Incorrecta"
             txtpasword.Text = ""
