@@ -1,0 +1,128 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class about
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+
+        Me.lbltitulo = New System.Windows.Forms.Label()
+        Me.lblprograma = New System.Windows.Forms.Label()
+        Me.lblversion = New System.Windows.Forms.Label()
+        Me.lblempresa = New System.Windows.Forms.Label()
+        Me.lblconjunto = New System.Windows.Forms.Label()
+        Me.lblpublicidad = New System.Windows.Forms.Label()
+        Me.btnexit = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'lbltitulo
+        '
+        Me.lbltitulo.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lbltitulo.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.lbltitulo.ForeColor = System.Drawing.Color.White
+        Me.lbltitulo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbltitulo.Location = New System.Drawing.Point(0, 0)
+        Me.lbltitulo.Name = "lbltitulo"
+        Me.lbltitulo.Size = New System.Drawing.Size(440, 24)
+        Me.lbltitulo.TabIndex = 0
+        Me.lbltitulo.Text = "Acerca de"
+        '
+        'lblprograma
+        '
+        Me.lblprograma.AutoSize = True
+        Me.lblprograma.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.lblprograma.Location = New System.Drawing.Point(16, 40)
+        Me.lblprograma.Name = "lblprograma"
+        Me.lblprograma.TabIndex = 1
+        Me.lblprograma.Text = ""
+        '
+        'lblversion
+        '
+        Me.lblversion.AutoSize = True
+        Me.lblversion.Location = New System.Drawing.Point(16, 72)
+        Me.lblversion.Name = "lblversion"
+        Me.lblversion.TabIndex = 2
+        Me.lblversion.Text = ""
+        '
+        'lblempresa
+        '
+        Me.lblempresa.AutoSize = True
+        Me.lblempresa.Location = New System.Drawing.Point(16, 96)
+        Me.lblempresa.Name = "lblempresa"
+        Me.lblempresa.TabIndex = 3
+        Me.lblempresa.Text = ""
+        '
+        'lblconjunto
+        '
+        Me.lblconjunto.AutoSize = True
+        Me.lblconjunto.Location = New System.Drawing.Point(16, 120)
+        Me.lblconjunto.Name = "lblconjunto"
+        Me.lblconjunto.TabIndex = 4
+        Me.lblconjunto.Text = ""
+        '
+        'lblpublicidad
+        '
+        Me.lblpublicidad.Location = New System.Drawing.Point(16, 148)
+        Me.lblpublicidad.Name = "lblpublicidad"
+        Me.lblpublicidad.Size = New System.Drawing.Size(408, 48)
+        Me.lblpublicidad.TabIndex = 5
+        Me.lblpublicidad.Text = ""
+        '
+        'btnexit
+        '
+        Me.btnexit.Location = New System.Drawing.Point(339, 204)
+        Me.btnexit.Name = "btnexit"
+        Me.btnexit.Size = New System.Drawing.Size(85, 28)
+        Me.btnexit.TabIndex = 6
+        Me.btnexit.Text = "Aceptar"
+        '
+        'about
+        '
+        Me.AcceptButton = Me.btnexit
+        Me.CancelButton = Me.btnexit
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(440, 242)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Acerca de"
+        Me.Controls.Add(Me.btnexit)
+        Me.Controls.Add(Me.lblpublicidad)
+        Me.Controls.Add(Me.lblconjunto)
+        Me.Controls.Add(Me.lblempresa)
+        Me.Controls.Add(Me.lblversion)
+        Me.Controls.Add(Me.lblprograma)
+        Me.Controls.Add(Me.lbltitulo)
+        Me.Name = "about"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents lbltitulo As System.Windows.Forms.Label
+    Friend WithEvents lblprograma As System.Windows.Forms.Label
+    Friend WithEvents lblversion As System.Windows.Forms.Label
+    Friend WithEvents lblempresa As System.Windows.Forms.Label
+    Friend WithEvents lblconjunto As System.Windows.Forms.Label
+    Friend WithEvents lblpublicidad As System.Windows.Forms.Label
+    Friend WithEvents btnexit As System.Windows.Forms.Button
+End Class
