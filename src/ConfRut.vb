@@ -18,7 +18,8 @@ Public Class ConfRut
             txtclavebase.Text = Password_Global
             txtprincipal.Text = RutaMain.ToString
             txtrespaldo.Text = RutaBackup.ToString
-            txtmysql.Text = RutaMysqlS.ToString
+            ' An empty PATH3 comes back as a lone "\" (AsiggDats ends every folder with one).
+            txtmysql.Text = If(RutaMysqlS.ToString = "\", "", RutaMysqlS.ToString)
             txtnube.Text = RoutInCloud.ToString
             txtcarpeta.Text = Replace(Mid(EmpFolder, Len(TnFold) + 1), "\", "")
             chktareas.Checked = NroInstancias

@@ -1,4 +1,8 @@
 Public Class PartnerKey
+    Private Sub PartnerKey_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lbltitulo.BackColor = MyColorDordaBex
+    End Sub
+
     ''' <summary>
     ''' Only the code's own support key unlocks (SopDeclneNot); any other key locks again.
     ''' </summary>

@@ -1,4 +1,8 @@
 Public Class ccobro
+    Private Sub ccobro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lbltitulo.BackColor = MyColorDordaBex
+    End Sub
+
     ''' <summary>
     ''' Appends the line Cobremos reads at start (its last line counts): date, unlock code and
     ''' contact, tab-separated and encrypted.

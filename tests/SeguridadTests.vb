@@ -199,5 +199,6 @@ Public Class SeguridadTests
         Assert.False(Ltrue)
         Assert.Equal(0, LdemoX)
         Assert.Equal("ADMINISTRADORA SOL", Valor("SELECT hempresaf FROM fijos WHERE hdecov=10"))
+        IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath(), "isetempg606r.tmp"))
     End Sub
 End Class
