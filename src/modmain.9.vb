@@ -84,7 +84,8 @@ Partial Module modmain
     End Function
 
     ''' <summary>
-    ''' Prueba una vez el servidor y la base configurados, y dice al usuario qué falló.
+    ''' Prueba una vez el servidor y la base configurados, dice al usuario qué falló y le ofrece
+    ''' corregir los Datos del Servidor (valen desde el próximo inicio).
     ''' </summary>
     Friend Sub TestConecctions()
         Try
@@ -93,7 +94,8 @@ Partial Module modmain
                 cnx.ChangeDatabase(DBGlobal)
             End Using
         Catch ex As Exception
-            MsgBox("¡No se puede conectar con el Servidor de Datos!" & vbCrLf & "Servidor: " & Ser_localHost & vbCrLf & "Base de Datos: " & DBGlobal & vbCrLf & ex.Message, MsgBoxStyle.Critical Or MsgBoxStyle.SystemModal, "Servidor de Datos")
+            Dim revisar As MsgBoxResult = MsgBox("¡No se puede conectar con el Servidor de Datos!" & vbCrLf & "Servidor: " & Ser_localHost & vbCrLf & "Base de Datos: " & DBGlobal & vbCrLf & ex.Message & vbCrLf & vbCrLf & "¿Desea revisar los Datos del Servidor?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.SystemModal, "Servidor de Datos")
+            If revisar = MsgBoxResult.Yes Then ConfRut.ShowDialog()
         End Try
     End Sub
 
