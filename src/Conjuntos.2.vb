@@ -1,12 +1,12 @@
 Partial Public Class Conjuntos
     Inherits System.Windows.Forms.Form
 
-    Private Sub Conjuntos_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Conjuntos_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         MyBase.Dispose()
     End Sub
 
-    Private Sub Conjuntos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Conjuntos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Label17.BackColor = MyColorDordaBex
         Me.Label14.BackColor = MyColorDordaBex
@@ -298,7 +298,7 @@ Partial Public Class Conjuntos
         End If
     End Sub
 
-    Private Sub Conjuntos_Shown(sender As Object, e As EventArgs)
+    Private Sub Conjuntos_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Me.txtsearch.Focus()
     End Sub
 End Class

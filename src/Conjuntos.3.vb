@@ -66,12 +66,12 @@ Partial Public Class Conjuntos
             ' CDbl reads the number in the current culture, and the comma-to-dot Replace keeps the
             ' SQL literal valid where the decimal separator is a comma, e.g. "12,5" is written as
             ' 12.5. Single quotes become ´ before escaping, and they are removed from the email.
-            If Not CrearVarios("insert into conjunto(cjnombre,cjrif,cjtipo,cjcity,cjestado,cjdireccion,cjcorreo,cjtelefono,cjotros,cjadmin,cjsocial,cjdatosgl,cjinteres,cjporint,cjsecuencias,cjsaldoefec,cjsaldotrmoney,cjsaldocards) values('" & MySqlHelper.EscapeString(Replace(txtnombre.Text.ToUpper(), "'", "´")) & "','" & MySqlHelper.EscapeString(Replace(txtrif.Text, "'", "´")) & "'," & DeV_IDTipo(Replace(cmbtipo.Text, "'", "´")) & ",'" & MySqlHelper.EscapeString(Replace(txtcity.Text, "'", "´")) & "','" & MySqlHelper.EscapeString(Replace(txtestado.Text, "'", "´")) & "','" & MySqlHelper.EscapeString(Replace(txtdir.Text, "'", "´")) & "','" & MySqlHelper.EscapeString(Replace(txtmail.Text, "'", "")) & "','" & MySqlHelper.EscapeString(Replace(txtphone.Text, "'", "´")) & "','" & MySqlHelper.EscapeString(Replace(TxtOtros.Text, "'", "´")) & "','','',0," & DevInteres(cmbinteres.Text) & "," & Replace(CDbl(txtmaxpor.Text), ",", ".") & ",0," & Replace(CDbl(txtcash.Text), ",", ".") & "," & Replace(CDbl(txtsaldotrmoney.Text), ",", ".") & "," & Replace(CDbl(txtsaldocards.Text), ",", ".") & ");", 0) Then Exit Sub
+            If Not CrearVarios("insert into conjunto(cjnombre,cjrif,cjtipo,cjcity,cjestado,cjdireccion,cjcorreo,cjtelefono,cjotros,cjadmin,cjsocial,cjdatosgl,cjinteres,cjporint,cjsecuencias,cjsaldoefec,cjsaldotrmoney,cjsaldocards) values('" & MySqlHelper.EscapeString("" & Replace(txtnombre.Text.ToUpper(), "'", "´")) & "','" & MySqlHelper.EscapeString("" & Replace(txtrif.Text, "'", "´")) & "'," & DeV_IDTipo(Replace(cmbtipo.Text, "'", "´")) & ",'" & MySqlHelper.EscapeString("" & Replace(txtcity.Text, "'", "´")) & "','" & MySqlHelper.EscapeString("" & Replace(txtestado.Text, "'", "´")) & "','" & MySqlHelper.EscapeString("" & Replace(txtdir.Text, "'", "´")) & "','" & MySqlHelper.EscapeString("" & Replace(txtmail.Text, "'", "")) & "','" & MySqlHelper.EscapeString("" & Replace(txtphone.Text, "'", "´")) & "','" & MySqlHelper.EscapeString("" & Replace(TxtOtros.Text, "'", "´")) & "','','',0," & DevInteres(cmbinteres.Text) & "," & Replace(CDbl(txtmaxpor.Text), ",", ".") & ",0," & Replace(CDbl(txtcash.Text), ",", ".") & "," & Replace(CDbl(txtsaldotrmoney.Text), ",", ".") & "," & Replace(CDbl(txtsaldocards.Text), ",", ".") & ");", 0) Then Exit Sub
             MsgBox("¡Conjunto Creado Satisfactoriamente!", MsgBoxStyle.Information, "Conjuntos")
             ' The insert does not set cjid, so the new row is reloaded by its RIF.
             FindConjuntos(txtrif.Text, 1)
         ElseIf Toacc = 1 Then
-            If Not CrearVarios("Update conjunto Set cjnombre='" & MySqlHelper.EscapeString(Replace(txtnombre.Text, "'", "´")) & "',cjrif='" & MySqlHelper.EscapeString(Replace(txtrif.Text, "'", "´")) & "',cjtipo=" & DeV_IDTipo(Replace(cmbtipo.Text, "'", "´")) & ",cjcity='" & MySqlHelper.EscapeString(Replace(txtcity.Text, "'", "´")) & "',cjestado='" & MySqlHelper.EscapeString(Replace(txtestado.Text, "'", "´")) & "',cjdireccion ='" & MySqlHelper.EscapeString(Replace(txtdir.Text, "'", "´")) & "',cjcorreo ='" & MySqlHelper.EscapeString(Replace(txtmail.Text, "'", "")) & "',cjtelefono ='" & MySqlHelper.EscapeString(Replace(txtphone.Text, "'", "´")) & "',cjotros='" & MySqlHelper.EscapeString(Replace(TxtOtros.Text, "'", "´")) & "',cjinteres=" & DevInteres(cmbinteres.Text) & ",cjporint=" & Replace(CDbl(txtmaxpor.Text), ",", ".") & ",cjsaldoefec=" & Replace(CDbl(txtcash.Text), ",", ".") & ",cjsaldotrmoney=" & Replace(CDbl(txtsaldotrmoney.Text), ",", ".") & ",cjsaldocards=" & Replace(CDbl(txtsaldocards.Text), ",", ".") & " where cjid ='" & Val(txtid.Text) & "';", 0) Then Exit Sub
+            If Not CrearVarios("Update conjunto Set cjnombre='" & MySqlHelper.EscapeString("" & Replace(txtnombre.Text, "'", "´")) & "',cjrif='" & MySqlHelper.EscapeString("" & Replace(txtrif.Text, "'", "´")) & "',cjtipo=" & DeV_IDTipo(Replace(cmbtipo.Text, "'", "´")) & ",cjcity='" & MySqlHelper.EscapeString("" & Replace(txtcity.Text, "'", "´")) & "',cjestado='" & MySqlHelper.EscapeString("" & Replace(txtestado.Text, "'", "´")) & "',cjdireccion ='" & MySqlHelper.EscapeString("" & Replace(txtdir.Text, "'", "´")) & "',cjcorreo ='" & MySqlHelper.EscapeString("" & Replace(txtmail.Text, "'", "")) & "',cjtelefono ='" & MySqlHelper.EscapeString("" & Replace(txtphone.Text, "'", "´")) & "',cjotros='" & MySqlHelper.EscapeString("" & Replace(TxtOtros.Text, "'", "´")) & "',cjinteres=" & DevInteres(cmbinteres.Text) & ",cjporint=" & Replace(CDbl(txtmaxpor.Text), ",", ".") & ",cjsaldoefec=" & Replace(CDbl(txtcash.Text), ",", ".") & ",cjsaldotrmoney=" & Replace(CDbl(txtsaldotrmoney.Text), ",", ".") & ",cjsaldocards=" & Replace(CDbl(txtsaldocards.Text), ",", ".") & " where cjid ='" & Val(txtid.Text) & "';", 0) Then Exit Sub
             MsgBox("¡Conjunto Modificado Satisfactoriamente!", MsgBoxStyle.Information, "Conjuntos")
             FindConjuntos(txtid.Text, 0)
         End If
@@ -106,7 +106,7 @@ Partial Public Class Conjuntos
         ' An enabled Save button means a record is being edited, so New, Edit and Delete are
         ' ignored until it is saved or cancelled.
         If cmdsalvar.Enabled Then Exit Sub
-        lcjtos = CheckListConjuntosAll()
+        lcjtos = ContarConjuntos()
         ' Uses >= because one more complex at the limit would exceed it.
         If lcjtos >= MaxConuntosPermitidos Then
             MsgBox("¡El maximo de Conjuntos a Crear en el Modo de Licenciamiento actual es de " & MaxConuntosPermitidos & "!", MsgBoxStyle.Exclamation, "Maximo de Conjuntos Superados")
@@ -125,6 +125,18 @@ Partial Public Class Conjuntos
         txtnombre.Focus()
     End Sub
 
+
+    Private Function ContarConjuntos() As Integer
+        ' Only counts; CheckListConjuntosAll would also make the first complex the active one.
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return 0
+        Try
+            MyCommand.Connection = CoN
+            MyCommand.CommandText = "select count(*) from conjunto;"
+            ContarConjuntos = Val(MyCommand.ExecuteScalar().ToString)
+        Catch ex As Exception
+        End Try
+        CN_Close(CoN)
+    End Function
 
     Private Sub cmdedit_Click(sender As Object, e As EventArgs) Handles cmdedit.Click
         Dim ltipoos As String
