@@ -439,9 +439,9 @@ Partial Public Class Conjuntos
 
             Main.Text = "Sistemas DordaBex - Condominios  Ver.  1.0.9 - " & Microsoft.VisualBasic.Left(NombreEmpresa.ToString, 70) & " [" & ElTipoCjto.ToString & " " & NombreCjto.ToString & "]"
             MsgBox("Binevenido a: " & ElTipoCjto.ToString & " " & NombreCjto.ToString, MsgBoxStyle.Information, "Ingreso Satisfactorio")
-            ' The form closes once a complex is picked.
-            Me.Close()
-            Me.Dispose()
+            ' The form closes once a complex is picked, after the grid's click or key event is
+            ' over (FormClosing disposes it, and Mono's grid still uses itself after the event).
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
 
             Exit Sub
         End If

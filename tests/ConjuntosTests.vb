@@ -6,13 +6,14 @@ Imports System.Reflection
 Public Class ConjuntosTests
 
     ''' <summary>
-    ''' Simula al usuario que marca una fila de la rejilla y pulsa Enter.
+    ''' Simula el doble clic del usuario sobre una fila de la rejilla.
     ''' </summary>
     Private Shared Sub Elegir(ByVal rejilla As DataGridView, ByVal fila As Integer)
         rejilla.CurrentCell = rejilla(0, fila)
         Dim llamar = Sub(nombre As String, args As EventArgs) GetType(Control).GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rejilla, {args})
         llamar("OnClick", EventArgs.Empty)
-        llamar("OnKeyPress", New KeyPressEventArgs(Chr(13)))
+        llamar("OnDoubleClick", EventArgs.Empty)
+        Application.DoEvents()
     End Sub
 
     <Fact>
