@@ -91,7 +91,7 @@ Public Class BalanceEmpresa
 
         MyData = New DataTable
         MyCommand.Connection = CoN
-        MyCommand.CommandText = "select bid, btotal from where bidcjto=" + CStr(Val(lblidconjunto.Text)) + ";"
+        MyCommand.CommandText = "select bid, btotal from banco where bidcjto=" + CStr(Val(lblidconjunto.Text)) + ";"
         Try
             MyAdapter.SelectCommand = MyCommand
             MyAdapter.Fill(MyData)

@@ -242,7 +242,8 @@ Public Class Inquilinos
         MyCommand.CommandText = sql
         MyCommand.Parameters.Clear()
         For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
+            ' Replace on an empty box gives Nothing; the columns take '' instead of NULL.
+            MyCommand.Parameters.AddWithValue("@p" & n, If(valores(n), ""))
         Next
         Try
             MyCommand.ExecuteNonQuery()
