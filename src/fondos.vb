@@ -56,6 +56,7 @@ Public Class fondos
         End Try
         MyCommand.Parameters.Clear()
         CN_Close(CoN)
+        Mi_CargaFondo(db1.CurrentRow)
     End Sub
 
     Private Sub Mi_CargaFondo(ByVal fila As DataGridViewRow)
