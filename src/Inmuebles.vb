@@ -1,5 +1,6 @@
 Public Class Inmuebles
     Dim Toacc As Int16 'Variable tipo de accion en edicion (0=nuevo, 1=editar)
+    Dim slrow As Integer
 
     Private Sub Inmuebles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label17.BackColor = MyColorDordaBex
@@ -337,12 +338,15 @@ Public Class Inmuebles
 
     Private Sub db1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles db1.DoubleClick
         If db1.CurrentRow Is Nothing Then Exit Sub
+        slrow = db1.CurrentRow.Index
         ' Después del evento de la rejilla, porque elegir puede cerrar la ventana.
         Me.BeginInvoke(New MethodInvoker(AddressOf laccion1))
     End Sub
 
-    Private Sub db1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles db1.KeyPress
-        If e.KeyChar <> Chr(13) Or db1.CurrentRow Is Nothing Then Exit Sub
+    Private Sub db1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles db1.KeyDown
+        If e.KeyCode <> Keys.Enter Or db1.CurrentRow Is Nothing Then Exit Sub
+        ' La fila se toma antes de que Enter pase a la siguiente.
+        slrow = db1.CurrentRow.Index
         Me.BeginInvoke(New MethodInvoker(AddressOf laccion1))
     End Sub
 
@@ -350,8 +354,8 @@ Public Class Inmuebles
     ''' lblaccion 0 abre la ficha; 2 devuelve el id elegido a Recibos y cierra.
     ''' </summary>
     Private Sub laccion1()
-        If db1.CurrentRow Is Nothing Then Exit Sub
-        Dim idinm As Integer = Val(db1.CurrentRow.Cells(0).Value)
+        If slrow >= db1.RowCount Then Exit Sub
+        Dim idinm As Integer = Val(db1(0, slrow).Value)
         If lblaccion.Text = 2 Then
             Recibos.lblidref.Text = idinm
             Me.Close()

@@ -3,6 +3,7 @@
 ''' pantalla que lo abrió cuando chkopcion está marcado.
 ''' </summary>
 Public Class listarpropietarios
+    Dim slrow As Integer
 
     Private Sub listarpropietarios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = If(EsInquilinos(), "Listado de Inquilinos", "Listado de Propietarios")
@@ -52,8 +53,8 @@ Public Class listarpropietarios
     ''' Entrega el registro elegido a quien abrió el listado y cierra.
     ''' </summary>
     Private Sub Elegir()
-        If Not chkopcion.Checked Or db1.CurrentRow Is Nothing Then Exit Sub
-        Dim id As Integer = Val(db1.CurrentRow.Cells(0).Value)
+        If Not chkopcion.Checked Or slrow >= db1.RowCount Then Exit Sub
+        Dim id As Integer = Val(db1(0, slrow).Value)
         Select Case chkopcion.Text
             Case "Agregar Resultados de Inquilinos a Contratos"
                 ContratosAct.RellenarInquilinos(id)
@@ -74,15 +75,22 @@ Public Class listarpropietarios
     End Sub
 
     Private Sub db1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles db1.DoubleClick
+        If db1.CurrentRow Is Nothing Then Exit Sub
+        slrow = db1.CurrentRow.Index
         ' Después del evento de la rejilla, porque elegir cierra la ventana.
         Me.BeginInvoke(New MethodInvoker(AddressOf Elegir))
     End Sub
 
-    Private Sub db1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles db1.KeyPress
-        If e.KeyChar = Chr(13) Then Me.BeginInvoke(New MethodInvoker(AddressOf Elegir))
+    Private Sub db1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles db1.KeyDown
+        If e.KeyCode <> Keys.Enter Or db1.CurrentRow Is Nothing Then Exit Sub
+        ' La fila se toma antes de que Enter pase a la siguiente.
+        slrow = db1.CurrentRow.Index
+        Me.BeginInvoke(New MethodInvoker(AddressOf Elegir))
     End Sub
 
     Private Sub cmdelegir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdelegir.Click
+        If db1.CurrentRow Is Nothing Then Exit Sub
+        slrow = db1.CurrentRow.Index
         Elegir()
     End Sub
 
