@@ -26,7 +26,7 @@ Public Class ConjuntosTests
         AddHandler reloj.Tick, Sub()
                                    Dim p = Application.OpenForms.OfType(Of PagoCtrl).FirstOrDefault(Function(x) x.Visible)
                                    If p Is Nothing Then Exit Sub
-                                   For Each c As Control In {p.LBLTIPO, p.lblfinal, p.lbllocalid, p.lblcodigoclass, p.lblambito, p.lblafavor, p.txtndoc, p.txt3, p.txtdeudainicia}
+                                   For Each c As Control In {p.LBLTIPO, p.lblfinal, p.lbllocalid, p.lblcodigoclass, p.lblambito, p.lblafavor}
                                        leido(c.Name) = c.Text
                                    Next
                                    p.Close() : p.Dispose()
