@@ -3,7 +3,7 @@ Imports System.Text
 Partial Public Class ContratosAct
     Inherits System.Windows.Forms.Form
 
-    Private Sub Contratos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Contratos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Label14.BackColor = MyColorDordaBex
         Label17.BackColor = MyColorDordaBex

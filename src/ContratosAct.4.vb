@@ -498,7 +498,7 @@ Partial Public Class ContratosAct
         RenovarC.ShowDialog()
     End Sub
 
-    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click, cmdexit.Click
         If cmdsalvar.Enabled = True Then
             Exit Sub
         End If

@@ -29,7 +29,7 @@ Partial Public Class ContratosAct
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, cmdprint.Click
         If db1.Rows.Count = 0 Then
             Exit Sub
         End If
@@ -71,7 +71,7 @@ Partial Public Class ContratosAct
             newTextPrint = New String() {"", lt1.Text & " " & lto1.Text, "", lto1.Text, lto2.Text, lto3.Text, "", ""}
 
             iAnchoColumShowPrint3 = New Integer() {0, 100, 100, 100, 100, 100, 100, 150}
-            ReportSend.MadeReportPrinted(iNorma, DbRecip, (db1.RowCount - 1), "Listado de Cuotas del Contrato " & lblncontrato.Text,
+            ReportSend.MadeReportPrinted(iNorma, DbRecip, (DbRecip.RowCount - 1), "Listado de Cuotas del Contrato " & lblncontrato.Text,
                                          "Espacio " & lblespacio.Text, 7, 8, False, iShowColumPrint,
                                          iAnchoColumShowPrint, iAnchoColumShowPrint2, IsRightCol, newTextPrint, iAnchoColumShowPrint3, 0, False)
         ElseIf i = 2 Then
