@@ -106,8 +106,8 @@ Partial Public Class ContratosAct
 
                 For F As Integer = 0 To MyData.Rows.Count - 1
                     ' Column 5 is always "Mensual", column 6 holds the DevCobroSTR text and column
-                    ' 9 the acheck value.
-                    db1.Rows.Add(MyData.Rows(F).Item("acontid").ToString, MyData.Rows(F).Item("anamesp").ToString.ToUpper, MyData.Rows(F).Item("afechadesde").ToString.ToUpper, MyData.Rows(F).Item("afechahasta").ToString.ToUpper, DevStatusSTR(CDate(MyData.Rows(F).Item("afechadesde").ToString), CDate(MyData.Rows(F).Item("afechahasta").ToString)), "Mensual", DevCobroSTR(Val(MyData.Rows(F).Item("atipocobro").ToString.ToUpper)), Reemplazardecimales(MyData.Rows(F).Item("avalorporc").ToString), Val(MyData.Rows(F).Item("aidcjto").ToString), Val(MyData.Rows(F).Item("acheck").ToString))
+                    ' 9 the automatic renewal flag atipoalq.
+                    db1.Rows.Add(MyData.Rows(F).Item("acontid").ToString, MyData.Rows(F).Item("anamesp").ToString.ToUpper, MyData.Rows(F).Item("afechadesde").ToString.ToUpper, MyData.Rows(F).Item("afechahasta").ToString.ToUpper, DevStatusSTR(CDate(MyData.Rows(F).Item("afechadesde").ToString), CDate(MyData.Rows(F).Item("afechahasta").ToString)), "Mensual", DevCobroSTR(Val(MyData.Rows(F).Item("atipocobro").ToString.ToUpper)), Reemplazardecimales(MyData.Rows(F).Item("avalorporc").ToString), Val(MyData.Rows(F).Item("aidcjto").ToString), Val(MyData.Rows(F).Item("atipoalq").ToString))
                 Next
 
                 lblinmuebles.Text = "Contratos encontrados " & db1.RowCount
@@ -133,8 +133,8 @@ Partial Public Class ContratosAct
         For F As Integer = 0 To db1.Rows.Count - 1
             nosepuede += SiGeneraRecibosDeuda(CDate(db1.Item(2, F).Value), CDate(db1.Item(3, F).Value), CDate(Main.lblfecaja.Text), db1.Item(6, F).Value, db1.Item(7, F).Value, Val(db1.Item(8, F).Value), Val(db1.Item(0, F).Value))
 
-            ' Column 4 holds the text from DevStatusSTR and column 9 the acheck value, so this
-            ' test depends on the literal "Vencido" and on acheck being 1.
+            ' Column 4 holds the text from DevStatusSTR and column 9 the atipoalq flag, so this
+            ' test depends on the literal "Vencido" and on the automatic renewal being checked.
             If db1.Item(4, F).Value = "Vencido" And Val(db1.Item(9, F).Value) = 1 Then
                 Dim fechita As Date
                 Dim fechita2 As Date
@@ -155,8 +155,10 @@ Partial Public Class ContratosAct
                     Dim nuefecha1 As Date
                     Dim nuefecha2 As Date
 
-                    nuefecha1 = DateAdd(DateInterval.Day, 1, fechita)
-                    nuefecha2 = DateAdd(DateInterval.Month, difer, nuefecha1)
+                    ' The new period starts the day after the expired end and lasts as many whole
+                    ' months.
+                    nuefecha1 = DateAdd(DateInterval.Day, 1, fechita2)
+                    nuefecha2 = DateAdd(DateInterval.Month, difer, nuefecha1).AddDays(-1)
                     Dim renew As Boolean
                     renew = RenovarContrato(Val(db1.Item(0, F).Value), nuefecha1, nuefecha2, db1.Item(7, F).Value)
                     ' Receipts for the new period are generated only when RenovarContrato reports

@@ -489,9 +489,9 @@ Partial Public Class ContratosAct
         totmeses = DateDiff("M", delvencido.AddDays(-1), vencidohasta)
         ' The renewed period begins the day after the expired one ends.
         nuevadesde = DateAdd(DateInterval.Day, 1, txthasta.Value)
-        ' The new end is the new start plus the same month count, so it falls on the same day of
-        ' the month as the new start.
-        nuevahasta = DateAdd(DateInterval.Month, totmeses, nuevadesde)
+        ' The new end is the day before the new start plus the same month count, so the renewal
+        ' covers as many whole months.
+        nuevahasta = DateAdd(DateInterval.Month, totmeses, nuevadesde).AddDays(-1)
         RenovarC.txtdesde.Value = nuevadesde
         RenovarC.txthasta.Value = nuevahasta
         RenovarC.txthasta.Focus()
