@@ -88,6 +88,7 @@ Partial Public Class ContratosAct
             ' SinResultados1 is shared, so it is cleared before generating to count only this run.
             SinResultados1 = 0
             SiGeneraRecibosDeuda(txtdesde.Value, txthasta.Value, Main.lblfecaja.Text, cmbcobra.Text, txtvaloropor.Text, Val(lblidcjtoespacio.Text), Val(lblncontrato.Text))
+            ListarRecibosCuotas(Val(lblncontrato.Text))
             If SinResultados1 > 0 Then
                 MsgBox("¡No se prepararon algunos Recibos porque no existen valores de comdominios anterior al mes registrado!", MsgBoxStyle.Exclamation, "No se realizaron " & SinResultados1 & " Procesos, por datos insuficientes")
             End If
@@ -374,6 +375,7 @@ Partial Public Class ContratosAct
             txtvaloropor.Focus()
         End If
         EspaciosAl.Show()
+        EspaciosAl.BringToFront()
     End Sub
 
 
