@@ -335,7 +335,7 @@ Public Class R_reportes
                 If intlo = 1 And data1(1) = 2 Then
                     ' Field 1 is not shown. The amount always uses two decimals here, not decTot.
                     ReportesAll.db1.Rows.Add(data1(0), data1(2), data1(3), Format(CDbl(data1(4)), "#,##0.00"), data1(5), data1(6))
-                Else
+                ElseIf intlo = 0 And data1(1) = 1 Then
                     ReportesAll.db1.Rows.Add(data1(0), data1(2), data1(3), Format(CDbl(data1(4)), "#,##0.00"), data1(5), data1(6))
                 End If
             Loop
