@@ -12,7 +12,8 @@ Partial Module modmain
 #End Region
 
     ''' <summary>
-    ''' Appends one movement to a per-month file and returns True only when the write went through.
+    ''' Appends one movement to the year's file of the active complex and returns True only when
+    ''' the write went through.
     ''' Any failure to open or write gives False, never an exception.
     ''' </summary>
     Friend Function Guardar_OtherMoney_Moving(ByVal tip As String, ByVal moneda As String, ByVal ValorMoneda As Double, ByVal ValorCambio As Double, ByVal Valortotal As Double, ByVal cfecha As String, ByVal concept As String) As Boolean
@@ -23,9 +24,9 @@ Partial Module modmain
         Dim Todo As String = "{" & cfecha & Chr(9) & tip & Chr(9) & moneda & Chr(9) & ValorMoneda & Chr(9) & ValorCambio & Chr(9) & Valortotal & Chr(9) & concept
         Dim dt = eformatTime(cfecha)
         Dim dtchip As Date = CDate(dt)
-        ' The file name takes the month padded to two digits, then "-" and the year. Month 3 gives
-        ' "03-" followed by the year, so every movement of one month lands in the same file.
-        Dim xvariab As String = Format(Val(dtchip.Month), "00") & "-" & dtchip.Year
+        ' The file name joins the complex id and the year, as R_reportes.Inf_EspecialesAll reads it:
+        ' complex 1 in 2009 gives "SpDifMoney12009.dat".
+        Dim xvariab As String = IdCjtoActual & dtchip.Year
         Dim ruta As String = RutaMain.ToString & EmpFolder & "Servicios\" & "SpDifMoney" & xvariab & ".dat"
         ' FreeFile gives the next unused file number. It must be closed on every path, or that
         ' number stays taken.
