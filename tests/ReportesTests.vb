@@ -1,6 +1,6 @@
 ''' <summary>
-''' Reportes Generales (ReportesAll con el motor R_reportes), abiertos como los abre el menú de Main (Seguro 19) y
-''' alimentados por los escritores del propio programa.
+''' Reportes Generales (ReportesAll con el motor R_reportes), abiertos como los abre el menú de
+''' Main (Seguro 19) y alimentados por los escritores del propio programa.
 ''' </summary>
 Public Class ReportesTests
     Public Sub New()
