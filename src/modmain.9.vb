@@ -84,7 +84,8 @@ Partial Module modmain
     End Function
 
     ''' <summary>
-    ''' Prueba una vez el servidor y la base configurados, y dice al usuario qué falló.
+    ''' Prueba una vez el servidor y la base configurados, dice al usuario qué falló y le ofrece
+    ''' corregir los Datos del Servidor (valen desde el próximo inicio).
     ''' </summary>
     Friend Sub TestConecctions()
         Try
@@ -93,7 +94,8 @@ Partial Module modmain
                 cnx.ChangeDatabase(DBGlobal)
             End Using
         Catch ex As Exception
-            MsgBox("¡No se puede conectar con el Servidor de Datos!" & vbCrLf & "Servidor: " & Ser_localHost & vbCrLf & "Base de Datos: " & DBGlobal & vbCrLf & ex.Message, MsgBoxStyle.Critical Or MsgBoxStyle.SystemModal, "Servidor de Datos")
+            Dim revisar As MsgBoxResult = MsgBox("¡No se puede conectar con el Servidor de Datos!" & vbCrLf & "Servidor: " & Ser_localHost & vbCrLf & "Base de Datos: " & DBGlobal & vbCrLf & ex.Message & vbCrLf & vbCrLf & "¿Desea revisar los Datos del Servidor?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.SystemModal, "Servidor de Datos")
+            If revisar = MsgBoxResult.Yes Then ConfRut.ShowDialog()
         End Try
     End Sub
 
@@ -105,9 +107,10 @@ Partial Module modmain
         Try
             If carpeta = "" Then carpeta = RutaBackup.ToString
             My.Computer.FileSystem.CreateDirectory(carpeta)
-            Dim archivo As String = IO.Path.Combine(carpeta, ReemP(rif) & "_" & basedatos & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".sql")
+            ' mysqldump es un programa aparte: recibe las rutas con el separador del sistema.
+            Dim archivo As String = IO.Path.Combine(carpeta, ReemP(rif) & "_" & basedatos & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".sql").Replace("\"c, IO.Path.DirectorySeparatorChar)
             Dim programa As String = "mysqldump"
-            If RutaMysqlS.ToString.Trim("\"c, "/"c) <> "" Then programa = IO.Path.Combine(RutaMysqlS.ToString, programa)
+            If RutaMysqlS.ToString.Trim("\"c, "/"c) <> "" Then programa = IO.Path.Combine(RutaMysqlS.ToString, programa).Replace("\"c, IO.Path.DirectorySeparatorChar)
             Dim info As New ProcessStartInfo(programa, "--host=" & Ser_localHost & " --user=" & UserD3xDRoot & " --result-file=""" & archivo & """ " & basedatos)
             info.UseShellExecute = False
             info.CreateNoWindow = True

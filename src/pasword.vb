@@ -17,8 +17,10 @@ Public Class pasword
         ingresoOK = IngresoSafeKeyPass(myuser, txtpasword.Text)
 
         If ingresoOK Then
-            Me.Close()
+            ' The option runs while this dialog is still open: closed and disposed first, a message
+            ' or dialog it shows would leave this modal loop running under Mono.
             Seguridad(Val(Me.Tag), lblpasw.Tag)
+            Me.Close()
             Me.Dispose()
         Else
             lblpasw.Text = "Usuario o Clave Incorrecta"
