@@ -101,6 +101,29 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub TasaDesdeMainNoAbreSiSeCancelaLaClave()
+        Assert.True(CargarSetupValues())
+        ' Como tras el arranque: Seguro(6) dejó HRespA en True y la clave se pide.
+        WhitOutSafe = False : HRespA = True
+        Dim vistas As New List(Of String)
+        Dim reloj As New Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Visible AndAlso f.Name = "pasword" Then
+                                           vistas.Add(f.Name)
+                                           GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(DirectCast(f, pasword).txtpasword, New Object() {New KeyPressEventArgs(ChrW(27))})
+                                       ElseIf f.Visible AndAlso f.Name = "TasaChange" Then
+                                           vistas.Add(f.Name) : f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        Formas.Main.DefinirTasaDeCambioDeMonedasToolStripMenuItem.PerformClick()
+        reloj.Stop()
+        Assert.Equal({"pasword"}, vistas)
+    End Sub
+
+    <Fact>
     Public Sub BackupCopiaEnLaCarpetaElegida()
         Dim f = Formas.backup
         f.Show()
