@@ -251,7 +251,7 @@ Partial Public Class Bancos
             MsgBox("¡Esta Conciliación esta en un Mes distinto al Actual " & Savemes & "!", MsgBoxStyle.Exclamation, "Conciliaciones Bancarias Históricas")
             Dim lval2 As Short = MsgBox("¿Desea continuar con esta modificación?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Modificar o Registrar en Mes Histórico")
             If lval2 = vbNo Then Exit Sub
-            Seguro(83, "Eliminar Registro Ref. # " & db2(2, slrow1).Value & " en conciliación de Mes anterior " & lblmoving.Text)
+            HRespA = False : Seguro(83, "Eliminar Registro Ref. # " & db2(2, slrow1).Value & " en conciliación de Mes anterior " & lblmoving.Text)
             ' A historical deletion goes ahead only when HRespA is True after Seguro.
             If HRespA = False Then Exit Sub
             MsgBox("¡Estos cambios no afectarán el valor actual del Saldo de la Cuenta, solo afectarán la Conciliación!", MsgBoxStyle.Information, "Modificación Histórica de Conciliación")

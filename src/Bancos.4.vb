@@ -56,7 +56,7 @@ Partial Public Class Bancos
                 Exit Sub
             Else
                 ' Seguro sets HRespA; the entry goes ahead only if it comes back True.
-                Seguro(83, "Ingresar o Editar Registro en conciliación de Mes anterior " & lblmoving.Text)
+                HRespA = False : Seguro(83, "Ingresar o Editar Registro en conciliación de Mes anterior " & lblmoving.Text)
                 If Not HRespA Then Exit Sub
                 MsgBox("¡Estos cambios no afectarán el valor actual del Saldo de la Cuenta, solo afectarán la Conciliación!", MsgBoxStyle.Information, "Modificación Historica de Conciliación")
                 ' Anda marks a historical-month entry; from here on it skips every step that

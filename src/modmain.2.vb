@@ -312,6 +312,13 @@ Partial Module modmain
                 Return Nothing
             End If
             HRespA = True
+        ElseIf CodEA = 83 Then
+            DetermPross = "Modificar conciliación de Mes anterior"
+            If Not ValidarPrivilegios(CodEA) Then
+                MsgBox("Acceso denegado a este usuario", vbInformation, "Usuario no Autorizado")
+                Return Nothing
+            End If
+            HRespA = True
         ElseIf CodEA = 91 Then
             DetermPross = "Ingresar en Equipos, inmuebles y Mobiliario"
             If Not ValidarPrivilegios(CodEA) Then

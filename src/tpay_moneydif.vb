@@ -359,7 +359,7 @@ Public Class tpay_moneydif
 		If Not txttasacambio.ReadOnly Then Exit Sub
 		If cmbmoneda.Text = "" Then Exit Sub
 
-		Seguro(103, "Cambiar valor de Tasa de cambio " & cmbmoneda.Text)
+		HRespA = False : Seguro(103, "Cambiar valor de Tasa de cambio " & cmbmoneda.Text)
 		If HRespA Then
 			txttasacambio.ReadOnly = False : txttasacambio.Focus()
 		End If

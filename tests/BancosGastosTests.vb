@@ -56,6 +56,24 @@ Public Class BancosGastosTests
     End Sub
 
     <Fact>
+    Public Sub MovimientoEnUnMesAnteriorPasaPorSuPropiaClave()
+        Dim b = CuentaAbierta()
+        b.t2.PerformClick()
+        b.tladd.PerformClick()
+        b.cmbopera.Text = "Deposito"
+        b.txtref.Text = "R-75"
+        b.cmbfrom.Text = "No Especificado"
+        b.txtmontobs.Text = "75"
+        b.date2.Value = Today.AddMonths(-1)
+        HRespA = False
+        Responder(Sub() b.btnadd.PerformClick())
+        b.t2.PerformClick()
+        Assert.Equal(1, b.db2.Rows.Count)
+        Assert.Equal("1000", Valor("SELECT btotal FROM banco"))
+        b.Close()
+    End Sub
+
+    <Fact>
     Public Sub CuentaNuevaYSuMovimientoCambianElSaldo()
         Dim b = Formas.Bancos
         b.Show()
