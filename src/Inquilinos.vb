@@ -173,7 +173,8 @@ Public Class Inquilinos
     End Sub
 
     ''' <summary>
-    ''' Counts the rows in planalquila that point to this tenant. The result is 0 when the
+    ''' Counts the tenant contracts (atipoinq 0) in planalquila that point to this tenant; owner
+    ''' contracts keep an owner id in the same column. The result is 0 when the
     ''' connection does not open or the query fails, and the delete guard reads 0 as no linked
     ''' contracts.
     ''' </summary>
@@ -183,7 +184,7 @@ Public Class Inquilinos
         MyCommand.Connection = CoN
         Dim Conta As Integer = 0
         ' Val keeps the concatenated filter numeric.
-        Dim i As String = " where aidinqui=" & Val(bfind) & ""
+        Dim i As String = " where atipoinq=0 and aidinqui=" & Val(bfind) & ""
         MyCommand.CommandText = "select acontid FROM planalquila" & i & ";"
         MyAdapter.SelectCommand = MyCommand
         Try

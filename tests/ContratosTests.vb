@@ -280,4 +280,13 @@ Public Class ContratosTests
         Assert.Equal("1", Valor("SELECT astatuscont FROM planalquila WHERE acontid=" & sinClausula))
         Assert.Equal("3", Valor("SELECT count(*) FROM hcuotas WHERE hcontrato=" & sinClausula))
     End Sub
+
+    <Fact>
+    Public Sub ElContratoDeUnPropietarioNoCuentaParaElInquilinoDeIgualId()
+        Ejecutar("INSERT INTO planalquila (atipoinq, aidinqui) VALUES (1, " & iid & ")")
+        Dim f = Formas.Inquilinos
+        Assert.True(f.FindInquilinos(CStr(iid), 0))
+        Assert.Equal("0", f.lblcontratos.Text)
+        f.Dispose()
+    End Sub
 End Class
