@@ -118,7 +118,7 @@ Public Class proveedor
         FindProveedor(Val(db1.CurrentRow.Cells(0).Value))
     End Sub
 
-    Private Sub db1_DoubleClick(sender As Object, e As EventArgs) Handles db1.DoubleClick
+    Private Sub db1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles db1.CellDoubleClick
         If Val(lblaccion.Text) = 4 Then cmdelegir.PerformClick()
     End Sub
 
