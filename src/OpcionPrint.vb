@@ -247,7 +247,7 @@ Public Class OpcionPrint
     ''' casus picks the layout: 0 is the cheque front, 1 the payment voucher with the cheque, 2 the
     ''' cheque alone at its voucher position, and 3 the cheque back. Any other value attaches no
     ''' handler, so nothing is drawn. For 0 to 2, MisDatos1 needs at least 12 entries; for 3 it
-    ''' needs at least 3.
+    ''' needs at least 3. It returns False when the print dialog is cancelled or printing fails.
     ''' </summary>
     Friend Function MadeBankingData(ByVal Simprime As Boolean, casus As Short, ByVal MisDatos1() As String, ByVal nsizepaper As Boolean) As Boolean
         Dim MPageSet As New PageSettings()
@@ -300,6 +300,8 @@ Public Class OpcionPrint
                         AddHandler PrintDoc.PrintPage, AddressOf CheckBack
                     End If
                     PrintDoc.Print()
+                Else
+                    Return False
                 End If
             Else
                 If casus = 0 Then

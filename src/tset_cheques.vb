@@ -1,11 +1,14 @@
 ''' <summary>
 ''' Impresión de un cheque con los formatos de OpcionPrint.MadeBankingData: 0 cheque, 1 comprobante
 ''' de egreso con el cheque, 2 cheque en la posición del comprobante. Bancos (modo 0) y tpay_cheque
-''' (modo 3) llenan los datos con chequelon antes de mostrarlo.
+''' (modo 3) llenan los datos con chequelon antes de mostrarlo. El cheque impreso desde Bancos
+''' sale de su cuenta (idcuenta); en el modo 3 idcuenta es 0 y el pago lo registra PagoCtrl.
 ''' </summary>
 Public Class tset_cheques
+    Dim CuentaCheque As Integer
 
     Friend Sub chequelon(ByVal modo As Integer, ByVal idcuenta As Integer, ByVal titular As String, ByVal nrocuenta As String, ByVal banco As String, ByVal beneficiario As String, ByVal destino As String, ByVal monto As Double, ByVal fecha As String, ByVal lineas As Integer, ByVal detalle As String, ByVal concepto As String)
+        CuentaCheque = idcuenta
         txttitular.Text = titular
         txtcuenta.Text = nrocuenta
         txtbanco.Text = banco
@@ -43,8 +46,14 @@ Public Class tset_cheques
         If txtbeneficiario.Text = "" Then
             MsgBox("Debe especificar el Beneficiario del Cheque", MsgBoxStyle.Exclamation, "Datos Incompletos") : Exit Sub
         End If
+        If Not IsDate(txtfecha.Text) Then
+            MsgBox("Debe especificar la Fecha del Cheque", MsgBoxStyle.Exclamation, "Datos Incompletos") : Exit Sub
+        End If
         Dim op As New OpcionPrint
-        op.MadeBankingData(impresora, cmbformato.SelectedIndex, DatosCheque(), False)
+        If op.MadeBankingData(impresora, cmbformato.SelectedIndex, DatosCheque(), False) AndAlso impresora Then
+            ' Una sola vez por cheque: reimprimirlo no lo vuelve a descontar.
+            If Guardar_Bancos_Moving(CuentaCheque, "-", CDbl(txtmonto.Text), txtfecha.Text, txtnumero.Text, "Cheque " & txtbeneficiario.Text, False, "") Then CuentaCheque = 0
+        End If
     End Sub
 
     Private Sub btnimprimir_Click(sender As Object, e As EventArgs) Handles btnimprimir.Click
