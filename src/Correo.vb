@@ -92,7 +92,9 @@ Public Class Correo
         If UBound(conf) < 6 Then Return False
         If para = "" Then para = conf(5)
         Try
-            Using msg As New MailMessage(), smtp As New SmtpClient(conf(1), CInt(conf(2)))
+            ' Los anexos se desechan aparte: Mono no los suelta al desechar el mensaje y el PDF
+            ' enviado no se podría volver a escribir.
+            Using msg As New MailMessage(), smtp As New SmtpClient(conf(1), CInt(conf(2))), anexos As AttachmentCollection = msg.Attachments
                 msg.From = New MailAddress(If(conf(3) <> "", conf(3), conf(5)))
                 For Each dir1 As String In Split(para, ";")
                     If dir1.Trim <> "" Then msg.To.Add(dir1.Trim)

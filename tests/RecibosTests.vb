@@ -201,6 +201,18 @@ Public Class RecibosTests
     End Sub
 
     <Fact>
+    Public Sub ConfiguracionNoCuentaLasVentanasOcultas()
+        ' Mono deja oculto su diálogo de estado cada vez que imprime o muestra un recibo.
+        For n As Integer = 1 To 2
+            Dim oculta As New Form
+            oculta.Show() : oculta.Hide()
+        Next
+        WhereIam = False
+        Assert.Empty(Responder(Sub() Formas.Main.mnuparametros.PerformClick(), DialogResult.OK))
+        Assert.Same(Formas.Main, Formas.Setup.MdiParent)
+    End Sub
+
+    <Fact>
     Public Sub SendMailAllEntregaElReciboAlServidorDeCorreo()
         Dim puerto As Integer = New Random().Next(20000, 40000)
         Dim sumidero As New Process With {.StartInfo = New ProcessStartInfo("/usr/bin/python3", "-u -m smtpd -n -c DebuggingServer 127.0.0.1:" & puerto) With {.UseShellExecute = False, .RedirectStandardOutput = True}}
@@ -219,6 +231,8 @@ Public Class RecibosTests
             Responder(Sub() f.cmdfiniquito.PerformClick())
             Dim fila As Integer = Enumerable.Range(0, f.DbRecibos.RowCount).First(Function(i) Val(f.DbRecibos.Item(3, i).Value) = 1)
             Dim numero As String = f.DbRecibos.Item(0, fila).Value.ToString
+            Assert.True(f.SendMailAll(fila))
+            ' El mismo recibo se vuelve a enviar: el PDF anexado antes no quedó abierto.
             Assert.True(f.SendMailAll(fila))
             Threading.Thread.Sleep(1000)
             Dim texto As String
