@@ -106,7 +106,8 @@ Partial Public Class Recibos
         cmbgastos.Enabled = truep : cmbconceptos.Enabled = truep : txtdetalles.Enabled = truep : lblrefesp.Enabled = truep : txtmonto.Enabled = truep : btnadd.Enabled = truep : cmbmoneda.Enabled = truep
     End Sub
     Private Sub ClearAdds()
-        cmbgastos.Text = "" : cmbconceptos.Text = "" : txtdetalles.Text = "" : lblrefesp.Text = "" : txtmonto.Text = "" : lblclon.Text = "" : lblidref.Text = 0
+        ' Las listas se vacían por SelectedIndex: con Text = "" Mono deja visible la elección anterior.
+        cmbgastos.SelectedIndex = -1 : cmbconceptos.SelectedIndex = -1 : txtdetalles.Text = "" : lblrefesp.Text = "" : txtmonto.Text = "" : lblclon.Text = "" : lblidref.Text = 0
         ' Tags go back to 0, which GetConceptosAnd treats as "no concept". The currency returns to
         ' the default Mone.
         cmbgastos.Tag = 0 : cmbconceptos.Tag = 0 : lblrefesp.Text = "" : cmbmoneda.Text = Mone.ToString

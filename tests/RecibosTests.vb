@@ -79,6 +79,7 @@ Public Class RecibosTests
         Assert.Equal("LIMPIEZA MES|1000", Valor("SELECT CONCAT(rdesc, '|', rvalor) FROM recibos"))
         Assert.Equal("En Proceso", f.lblstatus.Text)
         Assert.Equal(1000.0, CDbl(f.lbltotgg.Text))
+        Assert.Equal("|", f.cmbgastos.Text & "|" & f.cmbconceptos.Text)
     End Sub
 
     <Fact>
