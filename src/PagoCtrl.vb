@@ -83,7 +83,7 @@ Public Class PagoCtrl
                 End If
 
                 'protocolo
-                PagonListo(Main.lblfecaja.Text, IdCjtoActual, Localinm, cliente2, movrecnum, NumDoc, CDbl(lblpagado.Text), 0.0, LaDifePago2, lblpgo.Text & " " & DetallePagar, Conse)
+                PagonListo(Main.lblfecaja.Text, IdCjtoActual, Localinm, cliente2, movrecnum, NumDoc, CDbl(lblpagado.Text), 0.0, Val(lblpgo.Tag), lblpgo.Text & " " & DetallePagar, Conse)
                 MsgBox("¡Pago Registrado correctamente!", MsgBoxStyle.Information, "Pagos realizados")
                 'pasar al historial del propietario actual
 
@@ -123,7 +123,7 @@ Public Class PagoCtrl
                 Dim Conse As String = "Pago DEUDA Específica inmueble"
                 Dim movrecnum As Integer = 2
                 LaDifePago2 = AumentarNumbers("b"c) 'crear codigo rapi de pagos
-                PagonListo(Main.lblfecaja.Text, IdCjtoActual, Val(lbllocalid.Text), Val(Inmuebles.txtidprop.Text), movrecnum, 0, CDbl(lblpagado.Text), 0.0, LaDifePago2, lblpgo.Text & " " & DetallePagar, Conse)
+                PagonListo(Main.lblfecaja.Text, IdCjtoActual, Val(lbllocalid.Text), Val(Inmuebles.txtidprop.Text), movrecnum, 0, CDbl(lblpagado.Text), 0.0, Val(lblpgo.Tag), lblpgo.Text & " " & DetallePagar, Conse)
                 MntoFac = "+"
                 Concept = " Pago Deuda (" & Val(txtndoc.Text) & ") Propietario: " & Inmuebles.txtrifprop.Text & "-" & Microsoft.VisualBasic.Left(Inmuebles.txtnombreprop.Text, 7) & "..."
                 Movimientores = 1
@@ -141,7 +141,7 @@ Public Class PagoCtrl
                 Dim Conse As String = "Aumento de Saldo a Favor Propietario"
                 Dim movrecnum As Integer = 3
                 LaDifePago2 = AumentarNumbers("b"c) 'crear codigo rapi de pagos
-                PagonListo(Main.lblfecaja.Text, IdCjtoActual, 0, Val(lbllocalid.Text), movrecnum, 0, CDbl(lblpagado.Text), 0.0, LaDifePago2, lblpgo.Text & " " & DetallePagar, Conse)
+                PagonListo(Main.lblfecaja.Text, IdCjtoActual, 0, Val(lbllocalid.Text), movrecnum, 0, CDbl(lblpagado.Text), 0.0, Val(lblpgo.Tag), lblpgo.Text & " " & DetallePagar, Conse)
                 MsgBox("¡Aumento de Saldo a Favor de Propietario, Registrado correctamente!", MsgBoxStyle.Information, "Pagos realizados")
                 MntoFac = "+"
                 Concept = " Pago Adelantado (Aumento de Saldo a Favor) Propietarios: " & Propietarios.txtrif.Text & "-" & Microsoft.VisualBasic.Left(Propietarios.txtnombre.Text, 7) & "..."
@@ -206,7 +206,7 @@ Public Class PagoCtrl
                 movrecnum = 1
                 inmeble1 = ""
             End If
-            PagonListo(Main.lblfecaja.Text, IdCjtoActual, cliente2, 0, movrecnum, NumDoc, CDbl(lblpagado.Text), 0.0, LaDifePago2, lblpgo.Text & " " & DetallePagar, Conse)
+            PagonListo(Main.lblfecaja.Text, IdCjtoActual, cliente2, 0, movrecnum, NumDoc, CDbl(lblpagado.Text), 0.0, Val(lblpgo.Tag), lblpgo.Text & " " & DetallePagar, Conse)
             MsgBox("¡Pago de Cuota Registrado correctamente!", MsgBoxStyle.Information, "Pagos realizados")
             MntoFac = "+"
             Concept = " Cobro Cuota (" & Val(txtndoc.Text) & ") Inquilino: " & ContratosAct.lblrifinquilino.Text & "-" & Microsoft.VisualBasic.Left(ContratosAct.lblnameinquilino.Text, 7) & "..."

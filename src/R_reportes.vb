@@ -186,13 +186,15 @@ Public Class R_reportes
             If IsNumeric(ReportesAll.db1.Item(2, i).Value) = False Then ReportesAll.db1.Item(2, i).Value = 0
             total(0) += CDbl(ReportesAll.db1.Item(2, i).Value)
 
-            ' Buckets are chosen by Val of column 5: 0 goes to cash, 4 to cheques, 1, 3, 13 or 14
-            ' to cards, and anything else to other payments. total(0) counts every row.
-            If Val(ReportesAll.db1.Item(5, i).Value) = 0 Then
+            ' Buckets are chosen by the medium named in column 5 (PagoCtrl's numbering): 1 goes to
+            ' cash, 6 to cheques, 2 or 3 to cards, and anything else to other payments. total(0)
+            ' counts every row.
+            Dim medio As Integer = amores.DevMedioPagpINT(CStr(ReportesAll.db1.Item(5, i).Value))
+            If medio = 1 Then
                 total(1) += CDbl(ReportesAll.db1.Item(2, i).Value)
-            ElseIf Val(ReportesAll.db1.Item(5, i).Value) = 4 Then
+            ElseIf medio = 6 Then
                 total(2) += CDbl(ReportesAll.db1.Item(2, i).Value)
-            ElseIf Val(ReportesAll.db1.Item(5, i).Value) = 1 Or Val(ReportesAll.db1.Item(5, i).Value) = 3 Or Val(ReportesAll.db1.Item(5, i).Value) = 13 Or Val(ReportesAll.db1.Item(5, i).Value) = 14 Then
+            ElseIf medio = 2 Or medio = 3 Then
                 total(3) += CDbl(ReportesAll.db1.Item(2, i).Value)
             Else
                 total(4) += CDbl(ReportesAll.db1.Item(2, i).Value)

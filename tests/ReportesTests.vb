@@ -35,6 +35,31 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub CobroConChequeSeVeComoChequeYSumaEnCheques()
+        ' El recibo se cobra en PagoCtrl como lo pide Inmuebles, con el cheque que deja tpay_cheque.
+        Ejecutar("INSERT INTO inmuebles (idinm, identificador, idpropi, ideuda, idcondjunto) VALUES (1, 'A-1', 1, 385, 1)")
+        Ejecutar("INSERT INTO recibofinal (frid, frcjto, fridprop, fridinm, frtotal) VALUES (7, 1, 1, 1, 385)")
+        Formas.Inmuebles.txtidprop.Text = "1"
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   If Not Formas.PagoCtrl.Visible Then Exit Sub
+                                   reloj.Stop()
+                                   Dim p = Formas.PagoCtrl
+                                   p.chkrecibo.Checked = False
+                                   p.lblcheque.Text = "385" : p.lbldet_cheques.Text = "123*BANCO UNO*385|"
+                                   p.SumaPagos()
+                                   p.BtnOK.PerformClick()
+                               End Sub
+        reloj.Start()
+        Prueba.Responder(Sub() PreparaCtrlPagoCobro(0, 1, 385, "Cobro", "7~", "7", Formas.Main.lblfecaja.Text, 0, 385, 0, True, 1, IdCjtoActual, ""))
+        reloj.Dispose()
+        Assert.Empty(Ver("Pagos Recibidos", "MES ACTUAL"))
+        Assert.Equal({"Cheque"}, Columna(5))
+        Assert.Equal("385,00|0,00", Formas.ReportesAll.lbe2.Text & "|" & Formas.ReportesAll.lbe1.Text)
+        Formas.ReportesAll.Close()
+    End Sub
+
+    <Fact>
     Public Sub SeguridadListaElInicioDelProducto()
         Seguridad(6, "")
         Assert.Empty(Ver("Informe de Seguridad", "HOY"))
