@@ -38,22 +38,7 @@ Public Class CuentaCont
     End Sub
 
     Private Function EjecutaCuenta(ByVal sql As String, ByVal valores As Object()) As Boolean
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return False
-        MyCommand.Connection = CoN
-        MyCommand.CommandText = sql
-        MyCommand.Parameters.Clear()
-        For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
-        Next
-        Try
-            MyCommand.ExecuteNonQuery()
-            CN_Close(CoN)
-            Return True
-        Catch ex As Exception
-            CN_Close(CoN)
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Cuentas de Gastos")
-            Return False
-        End Try
+        Return EjecutarConValores(sql, valores, "Cuentas de Gastos") >= 0
     End Function
 
     Private Function IdElegido() As Integer

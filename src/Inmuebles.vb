@@ -165,22 +165,7 @@ Public Class Inmuebles
     End Sub
 
     Private Function EjecutaInmueble(ByVal sql As String, ByVal valores As Object()) As Long
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return -1
-        MyCommand.Connection = CoN
-        MyCommand.CommandText = sql
-        MyCommand.Parameters.Clear()
-        For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
-        Next
-        Try
-            MyCommand.ExecuteNonQuery()
-            EjecutaInmueble = MyCommand.LastInsertedId
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Inmuebles")
-            EjecutaInmueble = -1
-        End Try
-        MyCommand.Parameters.Clear()
-        CN_Close(CoN)
+        Return EjecutarConValores(sql, valores, "Inmuebles")
     End Function
 
     Private Sub txtrifprop_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtrifprop.KeyPress

@@ -90,22 +90,7 @@ Public Class Propietarios
     ''' fila) o -1 si falla.
     ''' </summary>
     Private Function EjecutaPropietario(ByVal sql As String, ByVal valores As Object()) As Long
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return -1
-        MyCommand.Connection = CoN
-        MyCommand.CommandText = sql
-        MyCommand.Parameters.Clear()
-        For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
-        Next
-        Try
-            MyCommand.ExecuteNonQuery()
-            EjecutaPropietario = MyCommand.LastInsertedId
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Propietarios")
-            EjecutaPropietario = -1
-        End Try
-        MyCommand.Parameters.Clear()
-        CN_Close(CoN)
+        Return EjecutarConValores(sql, valores, "Propietarios")
     End Function
 
     Private Sub cmdsalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsalvar.Click

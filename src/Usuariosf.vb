@@ -116,21 +116,7 @@ Public Class Usuariosf
     End Function
 
     Private Function EjecutaUsuario(ByVal sql As String, ByVal valores As Object()) As Boolean
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return False
-        Try
-            Using cmd As New MySqlCommand(sql, CoN)
-                For n As Integer = 0 To valores.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & n, valores(n))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-            CN_Close(CoN)
-            Return True
-        Catch ex As Exception
-            CN_Close(CoN)
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Usuarios")
-            Return False
-        End Try
+        Return EjecutarConValores(sql, valores, "Usuarios") >= 0
     End Function
 
     Private Sub btnsalvar_Click(sender As Object, e As EventArgs) Handles btnsalvar.Click

@@ -90,22 +90,7 @@ Public Class empleados
     End Function
 
     Private Function EjecutaEmpleado(ByVal sql As String, ByVal valores As Object()) As Boolean
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return False
-        MyCommand.Connection = CoN
-        MyCommand.CommandText = sql
-        MyCommand.Parameters.Clear()
-        For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
-        Next
-        Try
-            MyCommand.ExecuteNonQuery()
-            CN_Close(CoN)
-            Return True
-        Catch ex As Exception
-            CN_Close(CoN)
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Empleados")
-            Return False
-        End Try
+        Return EjecutarConValores(sql, valores, "Empleados") >= 0
     End Function
 
     ''' <summary>

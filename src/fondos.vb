@@ -76,21 +76,7 @@ Public Class fondos
     End Sub
 
     Private Function EjecutaFondo(ByVal sql As String, ByVal valores As Object()) As Boolean
-        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return False
-        MyCommand.Connection = CoN
-        MyCommand.CommandText = sql
-        MyCommand.Parameters.Clear()
-        For n As Integer = 0 To valores.Length - 1
-            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
-        Next
-        Try
-            MyCommand.ExecuteNonQuery()
-            EjecutaFondo = True
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fondos")
-        End Try
-        MyCommand.Parameters.Clear()
-        CN_Close(CoN)
+        Return EjecutarConValores(sql, valores, "Fondos") >= 0
     End Function
 
     Private Sub cmdsalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsalvar.Click

@@ -64,6 +64,29 @@ Partial Module modmain
     End Function
 
     ''' <summary>
+    ''' Ejecuta en CoN una sentencia cuyos valores van como parámetros @p0, @p1... Devuelve el id
+    ''' creado (0 si no crea ninguno), o -1 ante un error, que se muestra con el título dado.
+    ''' </summary>
+    Friend Function EjecutarConValores(ByVal sql As String, ByVal valores As Object(), ByVal titulo As String) As Long
+        If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Return -1
+        MyCommand.Connection = CoN
+        MyCommand.CommandText = sql
+        MyCommand.Parameters.Clear()
+        For n As Integer = 0 To valores.Length - 1
+            MyCommand.Parameters.AddWithValue("@p" & n, valores(n))
+        Next
+        Try
+            MyCommand.ExecuteNonQuery()
+            EjecutarConValores = MyCommand.LastInsertedId
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, titulo)
+            EjecutarConValores = -1
+        End Try
+        MyCommand.Parameters.Clear()
+        CN_Close(CoN)
+    End Function
+
+    ''' <summary>
     ''' Lleva la base de datos de la versión dada a MyDBersion. El esquema 16 es el primero que
     ''' distribuye el programa, así que sólo queda registrar la versión.
     ''' </summary>
