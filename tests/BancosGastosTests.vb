@@ -6,29 +6,6 @@ Public Class BancosGastosTests
         Prueba.Base()
     End Sub
 
-    ''' <summary>
-    ''' Corre la acción y, cuando aparece el diálogo modal de tipo T, le aplica "dentro".
-    ''' </summary>
-    Private Shared Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal dentro As Action(Of T))
-        Dim hecho As Boolean = False
-        Dim reloj As New Timer With {.Interval = 100}
-        AddHandler reloj.Tick, Sub()
-                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing OrElse hecho Then Exit Sub
-                                   hecho = True
-                                   reloj.Stop()
-                                   dentro(f)
-                               End Sub
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Stop()
-            reloj.Dispose()
-        End Try
-        Assert.True(hecho, GetType(T).Name & " no se abrió")
-    End Sub
-
     Private Shared Sub PagarEnEfectivo(ByVal p As PagoCtrl, ByVal monto As Double)
         p.chkrecibo.Checked = False
         p.lblcash.Text = My_Formati(monto, decTot, 1)

@@ -22,29 +22,6 @@ Public Class ContratosTests
         Formas.EspaciosAl = Nothing
     End Sub
 
-    ''' <summary>
-    ''' Runs accion and, once a visible T is open (a modal dialog), hands it to alAbrir.
-    ''' </summary>
-    Private Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal alAbrir As Action(Of T))
-        Dim visto As Boolean = False
-        Dim reloj As New Timer With {.Interval = 100}
-        AddHandler reloj.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing OrElse visto Then Return
-                                   visto = True
-                                   reloj.Stop()
-                                   alAbrir(f)
-                               End Sub
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Stop()
-            reloj.Dispose()
-        End Try
-        Assert.True(visto, GetType(T).Name & " no se abrió")
-    End Sub
-
     Private Function Espacio(ByVal nombre As String) As Integer
         Ejecutar("INSERT INTO espacios (enameesp, edimension, eidcjto, enamecjto) VALUES ('" & nombre & "', '20 M2', 1, 'RESIDENCIAS PRUEBA')")
         Return CInt(Valor("SELECT max(eidesp) FROM espacios"))

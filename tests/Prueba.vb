@@ -104,6 +104,29 @@ Friend Module Prueba
         Return vistos
     End Function
 
+    ''' <summary>
+    ''' Corre la acción y, cuando aparece el diálogo modal de tipo T, le aplica "dentro".
+    ''' </summary>
+    Friend Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal dentro As Action(Of T))
+        Dim hecho As Boolean = False
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing OrElse hecho Then Exit Sub
+                                   hecho = True
+                                   reloj.Stop()
+                                   dentro(f)
+                               End Sub
+        reloj.Start()
+        Try
+            accion()
+        Finally
+            reloj.Stop()
+            reloj.Dispose()
+        End Try
+        Assert.True(hecho, GetType(T).Name & " no se abrió")
+    End Sub
+
     Private Function TextoDe(ByVal f As Form) As String
         Dim campo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         If campo IsNot Nothing Then Return f.Text & ": " & CStr(campo.GetValue(f))
