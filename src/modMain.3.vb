@@ -256,7 +256,7 @@ Partial Module modmain
         ElseIf Value = 90 Then
             Num2Text = "NOVENTA"
         ElseIf Value < 100 Then
-            Num2Text = Num2Text(CLng(valueR) \ 10 * 10) & " Y " & Num2Text(CDbl(valueR) Mod 10)
+            Num2Text = Num2Text((CLng(valueR) \ 10) * 10) & " Y " & Num2Text(CDbl(valueR) Mod 10)
         ElseIf Value = 100 Then
             Num2Text = "CIEN"
         ElseIf Value < 200 Then
@@ -272,7 +272,7 @@ Partial Module modmain
         ElseIf Value = 900 Then
             Num2Text = "NOVECIENTOS"
         ElseIf Value < 1000 Then
-            Num2Text = Num2Text(CLng(valueR) \ 100 * 100) & " " & Num2Text(CDbl(valueR) Mod 100)
+            Num2Text = Num2Text((CLng(valueR) \ 100) * 100) & " " & Num2Text(CDbl(valueR) Mod 100)
         ElseIf Value = 1000 Then
             Num2Text = "MIL"
         ElseIf Value < 2000 Then

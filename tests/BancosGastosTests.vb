@@ -193,4 +193,11 @@ Public Class BancosGastosTests
         Assert.Equal(CDbl(200), CDbl(em.lbldeuda.Text))
         em.Close()
     End Sub
+
+    <Fact>
+    Public Sub ElMontoDelChequeSeEscribeEnLetras()
+        Assert.Equal("CUARENTA Y CINCO", Num2Text("45"))
+        Assert.Equal("CUATROCIENTOS CINCUENTA, CON 25 CTS.", Num2Text(Format(450.25, "0.00")))
+        Assert.Equal("UN MILLON DOSCIENTOS TREINTA Y CUATRO MIL QUINIENTOS SESENTA Y SIETE, CON 89 CTS.", Num2Text(Format(1234567.89, "0.00")))
+    End Sub
 End Class
