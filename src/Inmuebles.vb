@@ -204,7 +204,7 @@ Public Class Inmuebles
             MsgBox("¡El valor de la Alícuota es incorrecto!", MsgBoxStyle.Exclamation, "Valor incorrecto")
             txtalicuota.Focus() : Exit Sub
         End If
-        If Val(txtidprop.Text) = 0 Then BuscarPropietario()
+        BuscarPropietario()
         If Val(txtidprop.Text) = 0 Then txtrifprop.Focus() : Exit Sub
         Dim datos As Object() = {txtidentificador.Text, txtnombreinm.Text, txtnombreprop.Text, Val(txtidprop.Text), CDbl(txtalicuota.Text), If(chkinquilino.Checked, 1, 0), TxtOtros.Text, IdCjtoActual, Val(txtidinm.Text)}
         Dim idinm As Long = Val(txtidinm.Text)

@@ -172,6 +172,29 @@ Public Class ConjuntosTests
     End Sub
 
     <Fact>
+    Public Sub InmuebleModificadoTomaElPropietarioDelRifEscrito()
+        Prueba.Base()
+        Prueba.Ejecutar("INSERT INTO propietarios (pcid, pcrif, pcnombre) VALUES (7, 'V5555', 'LUIS ROJAS'), (8, 'V-6666', 'ANA PEREZ')")
+        Prueba.Ejecutar("INSERT INTO inmuebles (idinm, identificador, idpropi, inombrepropi, idcondjunto, ialicuota) VALUES (3, 'A-1', 7, 'LUIS ROJAS', 1, 2)")
+        Dim f = Formas.Inmuebles
+        f.Show()
+        Assert.True(f.FindInmuebles(3))
+        Dim vistos = Prueba.Responder(Sub()
+                                          f.cmdedit.PerformClick()
+                                          f.txtrifprop.Text = "V9999"
+                                          f.cmdsalvar.PerformClick()
+                                      End Sub)
+        Assert.Contains(vistos, Function(v) v.Contains("No existe un Propietario"))
+        Assert.Equal("7", Prueba.Valor("SELECT idpropi FROM inmuebles WHERE idinm=3"))
+        Prueba.Responder(Sub()
+                             f.txtrifprop.Text = "V6666"
+                             f.cmdsalvar.PerformClick()
+                         End Sub)
+        Assert.Equal("8 ANA PEREZ", Prueba.Valor("SELECT concat(idpropi, ' ', inombrepropi) FROM inmuebles WHERE idinm=3"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub InmueblesAbreElCobroDeRecibosYElDeLaDeuda()
         Prueba.Base()
         Prueba.Ejecutar("INSERT INTO propietarios (pcid, pcrif, pcnombre, pcacuerdo) VALUES (7, 'V5555', 'LUIS ROJAS', 10)")
