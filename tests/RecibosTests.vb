@@ -82,6 +82,38 @@ Public Class RecibosTests
         Assert.Equal("|", f.cmbgastos.Text & "|" & f.cmbconceptos.Text)
     End Sub
 
+    ''' <summary>
+    ''' Pulsa el ratón en el punto dado del control, como el usuario (xdotool sobre la pantalla).
+    ''' </summary>
+    Private Shared Sub Clic(ByVal c As Control, ByVal x As Integer, ByVal y As Integer)
+        Dim p As Point = c.PointToScreen(New Point(x, y))
+        Dim xdo As Process = Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " sleep 0.3 click 1")
+        Do Until xdo.HasExited
+            Application.DoEvents()
+        Loop
+        For n As Integer = 1 To 20
+            Threading.Thread.Sleep(25) : Application.DoEvents()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TrasUnMensajeElTipoElegidoCargaSusConceptos()
+        Ejecutar("INSERT INTO tipegastos (tiid, tidesc, tivinc) VALUES (1, 'LIMPIEZA', 0), (2, 'ALQUILER LOCAL', 2)")
+        Dim m = Formas.Main
+        Responder(Sub() m.Show())
+        m.RecibosToolStripMenuItem.PerformClick()
+        Dim f = Formas.Recibos
+        f.cmdnew.PerformClick()
+        Assert.Single(Responder(Sub() f.btnadd.PerformClick()))
+        Dim combo = f.cmbgastos
+        Clic(combo, combo.Width - 8, combo.Height \ 2)
+        Clic(combo, 20, combo.Height + combo.ItemHeight * combo.Items.IndexOf("Ingresos Generales") + combo.ItemHeight \ 2 + 2)
+        Assert.Equal("Ingresos Generales", combo.Text)
+        Assert.Equal("2", CStr(combo.Tag))
+        Assert.Equal({"ALQUILER LOCAL [2]"}, f.cmbconceptos.Items.Cast(Of String))
+        m.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ProcesarElPeriodoEscribeRecibosYDeudas()
         Dim f = PeriodoAbierto()
