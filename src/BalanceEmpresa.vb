@@ -312,11 +312,11 @@ Public Class BalanceEmpresa
         Try
             If R.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The footer is tab-separated to match the exported columns. Any exception here is
-                ' swallowed with no message.
+                ' shown to the user in a message.
                 If ExportarReporteS(db1, "BALANCE ADMINISTRATIVO AL " + LFECHA.Text, R.FileName, vbNewLine + "Totales " + Mone.ToString + vbTab + lbla.Text + vbTab + lblb.Text) Then MsgBox("¡Exportado satisfactoriamente!", vbInformation, "Exportar") Else MsgBox("Imposible Exportar archivo", vbExclamation, "No Encontrado")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Exportar")
         End Try
     End Sub
 
