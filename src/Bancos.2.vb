@@ -194,6 +194,7 @@ Partial Public Class Bancos
             LeerConcilia(3)
             Return True
         Catch ex As Exception
+            CN_Close(CoN)
             Return False
         End Try
     End Function
