@@ -69,10 +69,13 @@ Partial Public Class Conjuntos
         If bfind = "" Then
             Exit Function
         End If
-        ' Dots and dashes are stripped for every search mode. This lets a tax id typed as
+        ' Dots and dashes are stripped only for the tax id search. This lets a tax id typed as
         ' "J-123.456-7" match cjrif with its dashes removed.
-        bfind = Replace(Trim(bfind), ".", "")
-        bfind = Replace(bfind, "-", "")
+        bfind = Trim(bfind)
+        If buscaBy = 1 Then
+            bfind = Replace(bfind, ".", "")
+            bfind = Replace(bfind, "-", "")
+        End If
 
         If Not ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) Then Exit Function
 
@@ -132,6 +135,9 @@ Partial Public Class Conjuntos
             Return True
         Catch ex As Exception
             CN_Close(CoN)
+            Me.tlbancos.Enabled = False
+            Me.tlfondos.Enabled = False
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Return False
         End Try
 
