@@ -100,7 +100,7 @@ Partial Public Class Conjuntos
         Dim oSaveFD As New SaveFileDialog
         oSaveFD.Title = "Exportar Listado de Conjuntos"
         oSaveFD.Filter = "Archivo de Excel (*.xls) |*.xls| Archivo de texto delimitado por tabulaciones (*.txt) |*.txt"
-        ' Any exception during the dialog or the export is caught and no message is shown.
+        ' Any exception during the dialog or the export is caught and its message is shown.
         Try
             If oSaveFD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If ExportarReporteS(db1, "Listado de Conjuntos", oSaveFD.FileName, "") = True Then
@@ -110,6 +110,7 @@ Partial Public Class Conjuntos
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Imposible Exportar archivo: " & ex.Message, MsgBoxStyle.Exclamation, "Exportar")
         End Try
     End Sub
     ''' <summary>
