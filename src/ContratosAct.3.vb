@@ -40,8 +40,8 @@ Partial Public Class ContratosAct
             txthasta.Focus()
             Exit Sub
         End If
-        ' Zero installments means the end month is before the start month.
-        If Val(lblcuotas.Text) = 0 Then
+        ' Zero or fewer installments means the end month is before the start month.
+        If Val(lblcuotas.Text) <= 0 Then
             MsgBox("¡No existen cuotas de cobro entre las fechas desde y hasta!", MsgBoxStyle.Exclamation, "Fechas Incorrectas, Sin cuotas")
             Exit Sub
         End If

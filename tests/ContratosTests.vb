@@ -118,6 +118,19 @@ Public Class ContratosTests
         Assert.Equal("1|" & iid & "|MARIA PEREZ|150|" & n, Valor("SELECT concat_ws('|', estatus, eidinquil, enombreinqui, evalorneg, econtratov) FROM espacios"))
         Assert.Equal(Mes(2) & "," & Mes(1) & "," & Mes(0), Valor("SELECT group_concat(hdata ORDER BY hcuota) FROM hcuotas WHERE hcontrato=" & n & " AND hmonto=150"))
         Assert.Equal(3, Formas.ContratosAct.DbRecip.RowCount)
+        ' Un fin dos meses antes del inicio no da cuotas y no se guarda.
+        Espacio("LOCAL 2")
+        Dim c = Formas.ContratosAct
+        Responder(Sub() c.cmdnew.PerformClick())
+        Assert.True(c.RellenarInquilinos(iid))
+        Selector().cmdescoger.PerformClick()
+        c.txtdesde.Focus()
+        c.txtdesde.Value = DateSerial(hoy.Year, hoy.Month, 1)
+        c.txthasta.Focus()
+        c.txthasta.Value = DateSerial(hoy.Year, hoy.Month - 1, 0)
+        c.txtvaloropor.Text = "150"
+        Assert.Contains(Responder(Sub() c.cmdsalvar.PerformClick()), Function(t) t.Contains("No existen cuotas"))
+        Assert.Equal(CStr(n), Valor("SELECT max(acontid) FROM planalquila"))
     End Sub
 
     <Fact>
