@@ -378,9 +378,9 @@ Partial Public Class gastos
     Private Sub cmbcondicion_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbcondicion.SelectedIndexChanged
         If cmbcondicion.Focused = False Then Exit Sub
         If cmbcondicion.Text = "Crédito" Then
-            txtvence.Enabled = False
-        Else
             txtvence.Enabled = True
+        Else
+            txtvence.Enabled = False
             txtvence.Text = txtemite.Text
         End If
         ajustartipo()
