@@ -52,13 +52,14 @@ Public Class HTM_print
             End If
         End If
         imain.Append(iclassTit & fini & Whatprint & ffin & iclassFin & endline)
+        Return True
     End Function
     Friend Function EndtHTM() As Boolean 'termina texto
         Try
-            imain.Append("</body></html>")
+            Dim itext As String = imain.ToString & "</body></html>"
             ' File number 1 is fixed, and Output mode overwrites an existing file.
             FileOpen(1, idatefile.ToString, OpenMode.Output)
-            PrintLine(1, imain.ToString)
+            PrintLine(1, itext)
 
             FileClose(1)
             ' Both buffers are cleared only after success, so a failed write keeps the path and
