@@ -96,6 +96,7 @@ Public Class Impresiones
         Catch exception As Exception
             MessageBox.Show(exception.Message)
         End Try
+        printPreviewDialog1.Dispose()
     End Sub
 
 #Region "Recibo de Pago paginas extensas"
@@ -313,8 +314,9 @@ Public Class Impresiones
             ' page.
             ev.Graphics.DrawString("Sistemas DordaBex - Condominios  Versión 1.0.9 Soluciones Profesionales en Software Administrativo Comercial y Especializado.  Visitenos en www.dordabex.example", New Font("Arial", 6, FontStyle.Regular), System.Drawing.Brushes.Black, corex, ev.MarginBounds.Bottom + 20)
             ' Reset after the last page so another pass over the same document, such as printing
-            ' from the preview window, starts again at row 0.
+            ' from the preview window, starts again at row 0, page 1 and the first category heading.
             ItemsImpresos = 0
+            Page1 = 1 : headel.Length = 0
             ev.HasMorePages = False
         Else
             ' Uses the 7-point regular font left by the row loop.
@@ -500,6 +502,7 @@ Public Class Impresiones
             ev.Graphics.DrawString(MensajeB.ToString, printFont, System.Drawing.Brushes.Black, corex, corey)
             ev.Graphics.DrawString("Sistemas DordaBex - Condominios  Versión 1.0.9 Soluciones Profesionales en Software Administrativo Comercial y Especializado.  Visitenos en www.dordabex.example", New Font("Arial", 6, FontStyle.Regular), System.Drawing.Brushes.Black, corex, ev.MarginBounds.Bottom + 20)
             ItemsImpresos = 0
+            Page1 = 1 : headel.Length = 0
             ev.HasMorePages = False
         Else
             corey = corey + printFont.GetHeight(ev.Graphics)
@@ -532,7 +535,9 @@ Public Class Impresiones
 
         'aqui va el logo si existe 
         If My.Computer.FileSystem.FileExists(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg") Then
-            ev.Graphics.DrawImage(Bitmap.FromFile(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg"), ev.MarginBounds.Width + 40, corey, 100, 100)
+            Using logo As Image = Bitmap.FromFile(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg")
+                ev.Graphics.DrawImage(logo, ev.MarginBounds.Width + 40, corey, 100, 100)
+            End Using
             desplazarField = 105
         End If
 
@@ -585,7 +590,9 @@ Public Class Impresiones
         Dim desplazarField As Integer = 0
         'aqui va el logo si existe 
         If My.Computer.FileSystem.FileExists(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg") Then
-            ev.Graphics.DrawImage(Bitmap.FromFile(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg"), ev.MarginBounds.Width + 40, corey, 100, 100)
+            Using logo As Image = Bitmap.FromFile(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg")
+                ev.Graphics.DrawImage(logo, ev.MarginBounds.Width + 40, corey, 100, 100)
+            End Using
             desplazarField = 105
         End If
 
@@ -643,6 +650,7 @@ Public Class Impresiones
     Public Function RecibodePago(ByVal DETPAGO As String) As Boolean
 
         pmensaje.Length = 0 : pmensaje.Append(DETPAGO)
+        Dim NumeroTomado As Boolean = False
 
         Try
             Dim pageSetup1 As New System.Drawing.Printing.PageSettings
@@ -660,15 +668,17 @@ Public Class Impresiones
             If DiagRst = DialogResult.OK Then
                 ' The voucher number is taken only after the user confirms the printer dialog.
                 Nrecibo.Length = 0 : Nrecibo.Append(AumentarNumbers("a"c))
+                NumeroTomado = True
 
                 AddHandler printDocument1.PrintPage, AddressOf RecibosHojaCarta
                 printDocument1.Print()
+                Return True
             End If
 
         Catch exception As Exception
-            ' Any exception in the Try block calls DisminuirNumbers with the same key before
-            ' reporting.
-            DisminuirNumbers("a"c)
+            ' An exception after the voucher number was taken calls DisminuirNumbers with the same
+            ' key before reporting.
+            If NumeroTomado Then DisminuirNumbers("a"c)
             MsgBox("No se puede imprimir, Error: " & exception.ToString, MsgBoxStyle.Critical, "Error de impresora")
             Return False
         End Try
@@ -826,6 +836,7 @@ Public Class Impresiones
         Catch exception As Exception
             MessageBox.Show(exception.Message)
         End Try
+        printPreviewDialog1.Dispose()
 
     End Sub
 
