@@ -383,10 +383,10 @@ Public Class Inquilinos
     End Sub
 
     Private Sub txtrif_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtrif.LostFocus
-        ' cmdcancel is enabled during both new and edit mode, so this owner check runs in either
-        ' mode. On a match, GetPropietario has already copied the owner's data into the fields
+        ' cmdcancel is enabled during both new and edit mode, so Toacc limits this owner check to
+        ' new mode. On a match, GetPropietario has already copied the owner's data into the fields
         ' before the cancel locks them.
-        If Not txtrif.Text = "" And cmdcancel.Enabled = True Then 'y en proceso de nuevo
+        If Not txtrif.Text = "" And cmdcancel.Enabled = True And Toacc = 0 Then 'y en proceso de nuevo
             If GetPropietario(txtrif.Text) Then
                 MsgBox("¡El posible inquilino ya existe como propietario, no es necesario crearlo como inquilino!", MsgBoxStyle.Exclamation, "El inquilino existe como propietario")
                 cmdcancel.PerformClick() : Exit Sub

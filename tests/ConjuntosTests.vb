@@ -270,6 +270,15 @@ Public Class ConjuntosTests
                          End Sub)
         Dim id As String = Prueba.Valor("SELECT iid FROM inquilinos WHERE irif='V77' AND icity='VALENCIA'")
         Assert.Equal(id, f.txtidinquil.Text)
+        ' Un inquilino que también es propietario se modifica: dejar su RIF no cancela la edición.
+        Prueba.Ejecutar("INSERT INTO propietarios (pcrif, pcnombre) VALUES ('V77', 'CARLOS LUGO')")
+        Prueba.Responder(Sub()
+                             f.cmdedit.PerformClick()
+                             GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtrif, {EventArgs.Empty})
+                             f.txtcity.Text = "MARACAY"
+                             f.cmdsalvar.PerformClick()
+                         End Sub)
+        Assert.Equal("MARACAY", Prueba.Valor("SELECT icity FROM inquilinos"))
         Prueba.Ejecutar("INSERT INTO planalquila (aidinqui) VALUES (" & id & ")")
         Assert.True(f.FindInquilinos(id, 0))
         Assert.Contains("Contratos Vigentes", Prueba.Responder(Sub() f.cmdkill.PerformClick()).Single)
