@@ -24,6 +24,7 @@ Public Class OpcionPrint
     Dim mtotales() As String
     Dim mcurr_tot() As Integer
     Dim ajustecheque As Boolean = False
+    Dim errorImpresion As Boolean = False
 
     ''' <summary>
     ''' The arguments are copied into fields before printing starts, because ToPrintStaff reads them
@@ -45,6 +46,7 @@ Public Class OpcionPrint
         maximoTotal = MaximoA
         PAGE1 = 1
         ItemsImpresos = 0
+        errorImpresion = False
         Objjt = objtt1
         ititulo = titula
         ititulo1 = titulb
@@ -88,7 +90,7 @@ Public Class OpcionPrint
                 PV.ShowDialog()
             End If
 
-            MadeReportPrinted = True
+            MadeReportPrinted = Not errorImpresion
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error de Impresión " & Err.Number, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             MadeReportPrinted = False
@@ -181,7 +183,9 @@ Public Class OpcionPrint
                 xpos = 20
                 If IC1 = True Then
                     xpos = xpos + 10
-                    ev.Graphics.DrawString(ItemsImpresos + 1, New Font("Arial", nfontsize1 - 2, FontStyle.Regular), Brushes.Gray, xpos, ypos + 1, stringFormat)
+                    Using fontNum As New Font("Arial", nfontsize1 - 2, FontStyle.Regular)
+                        ev.Graphics.DrawString(ItemsImpresos + 1, fontNum, Brushes.Gray, xpos, ypos + 1, stringFormat)
+                    End Using
                 End If
                 For j = 0 To ubo
                     xpos = xpos + mcurrent(j)
@@ -198,9 +202,9 @@ Public Class OpcionPrint
             Loop While (ypos < ev.MarginBounds.Bottom - 20) AndAlso (ItemsImpresos < maximoTotal + 1)
 
             ' Totals and the closing footer appear only on the page where ItemsImpresos has
-            ' reached maximoTotal. Every other page ends with the continuation note and asks for
+            ' passed maximoTotal. Every other page ends with the continuation note and asks for
             ' another page.
-            If ItemsImpresos >= maximoTotal Then
+            If ItemsImpresos > maximoTotal Then
                 xpos = 20
                 ItemsImpresos = 0
                 ev.Graphics.DrawLine(Pens.Gray, xpos, ypos, ev.MarginBounds.Width + 160, ypos)
@@ -238,6 +242,10 @@ Public Class OpcionPrint
 
             ToPrintStaff = True
         Catch ex As Exception
+            ItemsImpresos = 0
+            PAGE1 = 1
+            errorImpresion = True
+            MessageBox.Show(ex.Message, "Error de Impresión", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ToPrintStaff = False
         End Try
     End Function
@@ -269,6 +277,7 @@ Public Class OpcionPrint
         ' destination, 7 amount, 8 place shown before the date, 9 vertical shift, and 10 and 11
         ' the two endorsement flags. CheckBack reads 0 to 2 with other meanings.
         mtotales = MisDatos1
+        errorImpresion = False
 
         Dim PrintDoc As New PrintDocument
         PrintDoc.DefaultPageSettings = MPageSet
@@ -320,7 +329,7 @@ Public Class OpcionPrint
                 PV.ShowDialog()
             End If
 
-            MadeBankingData = True
+            MadeBankingData = Not errorImpresion
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error de Impresión " & Err.Number, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             MadeBankingData = False
@@ -342,7 +351,7 @@ Public Class OpcionPrint
         Try
             Dim totalnumero As String
             ' The amount is converted before anything is drawn. A non-numeric mtotales(7)
-            ' therefore throws into the empty Catch and leaves the page blank.
+            ' therefore throws into the Catch, which cancels the job before anything is drawn.
             totalnumero = modmain.Num2Text(Format(CDbl(mtotales(7)), "0.00")) & " **** "
             ' Moves the whole cheque down by three units per step of mtotales(9). Printer units
             ' are hundredths of an inch, so "5" moves it 0.15 inch. Val gives 0 for text that is
@@ -389,7 +398,9 @@ Public Class OpcionPrint
 
             ev.HasMorePages = False
         Catch ex As Exception
-
+            ev.Cancel = True
+            errorImpresion = True
+            MessageBox.Show(ex.Message, "Error de Impresión", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
@@ -588,7 +599,9 @@ Public Class OpcionPrint
 
             ev.HasMorePages = False
         Catch ex As Exception
-
+            ev.Cancel = True
+            errorImpresion = True
+            MessageBox.Show(ex.Message, "Error de Impresión", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
     Private Sub CheckBack(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
