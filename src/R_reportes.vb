@@ -167,6 +167,8 @@ Public Class R_reportes
 
         Catch ex As Exception
             CN_Close(CoN)
+            ReportesAll.db1.Rows.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Return False
         End Try
     End Function
