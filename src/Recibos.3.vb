@@ -76,6 +76,7 @@ Partial Public Class Recibos
                 pasa = MyData.Rows(0)("tidesc").ToString
                 CN_Close(CoN)
             Else
+                CN_Close(CoN)
             End If
             Return pasa
         Catch ex As Exception
@@ -95,6 +96,7 @@ Partial Public Class Recibos
                 pasa = MyData.Rows(0)("fdescribe").ToString
                 CN_Close(CoN)
             Else
+                CN_Close(CoN)
             End If
             Return pasa
         Catch ex As Exception
