@@ -13,7 +13,7 @@ Partial Public Class Recibos
                 'no
             Else
                 'si
-                If CheckPagosDid(lblmonth.Text, IdCjtoActual) > 0 Then
+                If CheckPagosDid(lblmonth.Text, IdCjtoActual) <> 0 Then
                     MsgBox("No puede Modificar el periodo " & lblmonth.Text & ", Ya ha recibido pagos!", MsgBoxStyle.Exclamation, "Periodo ya con pagos previos")
                     Exit Sub
                 End If
@@ -23,7 +23,7 @@ Partial Public Class Recibos
     End Sub
     ''' <summary>
     ''' Counts this period's receipts in the set that have a payment above zero. A failed query
-    ''' returns 0, the same answer as no payments.
+    ''' returns -1.
     ''' </summary>
     Friend Function CheckPagosDid(ByVal idatel As String, lcjto As Integer) As Integer
         Dim Resp As Integer = 0
@@ -39,7 +39,7 @@ Partial Public Class Recibos
             Return Resp
         Catch ex As Exception
             CN_Close(CoN)
-            Return Resp
+            Return -1
         End Try
 
     End Function
@@ -213,9 +213,14 @@ Partial Public Class Recibos
                 ' is stored in frtotint but not added to frtotal or ideuda.
                 If Val(dbafect.Item(7, xr).Value) > Val(lblinteres.Text) Then interes = deuda * CDbl(lblporint.Text) / 100
             End If
-            ' The lookup matches period and unit only. A failed lookup also returns False, which
-            ' sends the row to the insert path.
-            If GetReciboCompare(lblmonth.Text, idinm) = True Then
+            ' The lookup matches period and unit only. A failed lookup counts the row as failed
+            ' and skips it.
+            Dim existe As Boolean = GetReciboCompare(lblmonth.Text, idinm)
+            If reciboCompareFallo Then
+                nFail += 1
+                Continue For
+            End If
+            If existe = True Then
                 ' CStr writes the culture's decimal comma. Replacing it with a dot gives a SQL
                 ' numeric literal, so 1234,5 becomes 1234.5.
                 If CrearVarios("Update recibofinal SET frtot1=" & Replace(CStr(gastos), ",", ".") &
@@ -264,6 +269,7 @@ Partial Public Class Recibos
             ' A row counts as saved only when both the receipt write and the unit update succeed.
             ' A receipt written before a failed unit update stays in recibofinal.
             If Guardado = True Then
+                dbafect.Item(8, xr).Value = costo
                 nOk += 1
             Else
                 nFail += 1
@@ -326,8 +332,11 @@ Partial Public Class Recibos
         Return cuota + cargoInd + sumIgual4 + sumIgual2 - abonoInd
     End Function
 
+    Private reciboCompareFallo As Boolean = False
+
     Public Function GetReciboCompare(ByVal Periodol As String, ByVal idinm As Integer) As Boolean
-        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then Return False
+        reciboCompareFallo = False
+        If ConectaLe(Ser_localHost, UserD3xDRoot, PassD3xDRoot, DBGlobal) = False Then reciboCompareFallo = True : Return False
         MyData = New DataTable
         MyCommand.Connection = CoN
         MyCommand.CommandText = "select frid FROM recibofinal where frperiodo='" & MySqlHelper.EscapeString(Periodol) & "' and fridinm=" & idinm & ";"
@@ -341,6 +350,7 @@ Partial Public Class Recibos
             CN_Close(CoN)
             Return False
         Catch ex As Exception
+            reciboCompareFallo = True
             CN_Close(CoN)
             Return False
         End Try
@@ -349,7 +359,7 @@ Partial Public Class Recibos
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles tlprintall.Click
         ' Printing is allowed only for a closed period.
         If lblstatus.Text <> "Cerrado" Then Exit Sub
-        If db1.Rows.Count = 0 Then Exit Sub
+        If DbRecibos.RowCount = 0 Then Exit Sub
         Imprimirtodos(0, True)
     End Sub
 
