@@ -188,7 +188,7 @@ Partial Public Class Recibos
             If SaveFileDialog1.ShowDialog = DialogResult.OK Then
                 Dim ob As New dPdf
                 ' The success message appears only when PDFRecibos returns True; any exception
-                ' ends the export with no message.
+                ' ends the export with an error message.
                 If ob.PDFRecibos(SaveFileDialog1.FileName, dbpersonal, (lblmonth.Text & vbTab & DbRecibos.Item(0, slrow1).Value & vbTab & DbRecibos.Item(1, slrow1).Value & vbTab & DbRecibos.Item(2, slrow1).Value & vbTab & DbRecibos.Item(3, slrow1).Value & vbTab & DbRecibos.Item(4, slrow1).Value & vbTab & DbRecibos.Item(5, slrow1).Value & vbTab & lblgral.Text & vbTab & DbRecibos.Item(7, slrow1).Value & vbTab & DbRecibos.Item(8, slrow1).Value & vbTab & DbRecibos.Item(9, slrow1).Value & vbTab & DbRecibos.Item(10, slrow1).Value & vbTab & DbRecibos.Item(11, slrow1).Value & vbTab & DbRecibos.Item(12, slrow1).Value & vbTab & DbRecibos.Item(13, slrow1).Value & vbTab & DbRecibos.Item(14, slrow1).Value & vbTab & lblgral.Text & vbTab & 0), NombreCjto.ToString & " - (" & IDpais.ToString & " " & RifCjto.ToString & ")" & vbTab & 0 & vbTab & lblporint.Text & vbTab & lblmailcto.Text & vbTab & lblsocialnet.Text & vbTab & Lblnroctacjto.Text, Mone.ToString, lblmtasacambiomain.Text) Then
                     MsgBox("Archivo Exportado Satisfactoriamente", MsgBoxStyle.Information, "Proceso Satisfactorio")
 
@@ -196,6 +196,7 @@ Partial Public Class Recibos
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 End Class
