@@ -93,7 +93,7 @@ Partial Public Class Recibos
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub
@@ -209,8 +209,8 @@ Partial Public Class Recibos
             MyAdapter.Fill(MyData)
             If MyData.Rows.Count > 0 Then
                 pFind = MyData.Rows(0)("pccorreo").ToString
-                Call CN_Close(CoN)
             End If
+            Call CN_Close(CoN)
             Return pFind
 
         Catch ex As Exception
