@@ -8,6 +8,7 @@ Public Class RepFPagos
     ''' </summary>
     Dim slrow As Integer
     Dim page1 As Integer = 1
+    Dim nFilaIni As Integer = 0
 
     Private Sub RepFPagos_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The form is disposed on close, so callers must create a new instance to show it again.
@@ -191,6 +192,7 @@ Public Class RepFPagos
             printDialog1.Document = printDocument1
             ' TituloReportes receives page1, so it is reset before every print or preview.
             page1 = 1
+            nFilaIni = 0
             ' Only i = 0 is handled; any other value prints nothing. iNorma True prints through
             ' the printer dialog, and False opens a preview.
             If i = 0 Then
@@ -211,6 +213,10 @@ Public Class RepFPagos
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            PrintPreviewDialog1.Dispose()
+            printDialog1.Dispose()
+            printDocument1.Dispose()
         End Try
     End Sub
 
@@ -236,8 +242,9 @@ Public Class RepFPagos
 
         fY += ffont.GetHeight(ev.Graphics) + 10
 
-        For nnrow = 0 To db1.Rows.Count - 1
+        For nnrow = nFilaIni To db1.Rows.Count - 1
             Dim nAncho As Integer = 50
+            fFont8.Dispose()
             ' Header rows carry their numeric ID in column 0. Detail rows have an empty ID, which
             ' Val reads as 0, so they print smaller and indented.
             If Val(db1.Item(0, nnrow).Value) > 0 Then
@@ -249,6 +256,13 @@ Public Class RepFPagos
                 fXL = 60
                 fFont8 = New Font("Arial", 9, FontStyle.Regular)
                 nAncho = ev.MarginBounds.Width + 100
+            End If
+            If nnrow > nFilaIni AndAlso fY + fFont8.GetHeight() + 1 > ev.MarginBounds.Bottom Then
+                nFilaIni = nnrow
+                ffont.Dispose()
+                fFont8.Dispose()
+                ev.HasMorePages = True
+                Exit Sub
             End If
             ' The rectangle is 400 wide and one line high, so longer descriptions are cut at that
             ' width.
@@ -262,8 +276,11 @@ Public Class RepFPagos
         'Draw Line
         ev.Graphics.DrawLine(Pens.Gray, 20, fY, ev.MarginBounds.Width + 160, fY)
         fY += fFont8.GetHeight() + 10
+        ffont.Dispose()
+        fFont8.Dispose()
+        nFilaIni = 0
 
-        ' Output is always a single page.
+        ' This is the last page of the report.
         ev.HasMorePages = False
     End Sub
 End Class
