@@ -96,7 +96,8 @@ Public Class Reportes
             Dim fechaHoy As Date = CDate(Main.lblfecaja.Text)
 
             ' The picker text is in short format, so these compare whole days only.
-            If fechaDesde = fechaHasta Then
+            If sel_cmd = 2 Then
+            ElseIf fechaDesde = fechaHasta Then
                 MsgBox("¡No puede Preparar un Rango con fechas Iguales!", MsgBoxStyle.Exclamation, "Parametros Incorrectos")
             ElseIf fechaDesde = fechaHoy Then
                 MsgBox("¡No puede Preparar un Rango Iniciando Hoy!", MsgBoxStyle.Exclamation, "Parametros Incorrectos")
@@ -326,7 +327,7 @@ Public Class Reportes
                     ' decimals, so 1234.5 becomes 1,234.50 with comma thousands. Fields 2 to 6
                     ' fill columns 1 to 5, and field 1 is not shown.
                     mreports.dbh.Rows.Add(readL(0), readL(2), readL(3), Format(CDbl(readL(4)), "#,##0.00"), readL(5), readL(6))
-                Else
+                ElseIf intlo = 0 And readL(1) <> 2 Then
                     mreports.dbh.Rows.Add(readL(0), readL(2), readL(3), Format(CDbl(readL(4)), "#,##0.00"), readL(5), readL(6))
                 End If
 

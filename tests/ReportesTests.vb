@@ -76,6 +76,9 @@ Public Class ReportesTests
         Assert.Equal("150,50", Columna(3)(0))
         Assert.Empty(Ver("Cheques Emitidos", "MES ACTUAL"))
         Assert.Equal({"900"}, Columna(1))
+        ' El historial de Reportes lee el mismo archivo del mes.
+        Assert.True(Formas.Reportes.Inf_ChequesInt(Format(CDate(Formas.Main.lblfecaja.Text), "MM-yyyy"), 0))
+        Assert.Equal({"123"}, Formas.mreports.dbh.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
         Formas.ReportesAll.Close()
     End Sub
 
