@@ -24,7 +24,7 @@ Public Class SendAll
                 conta += 1
                 Label13.Text = "Enviado " & conta & " de " & Recibos.DbRecibos.Rows.Count
             End If
-            Pb1.Value = cuenta
+            Pb1.Value = cuenta + 1
             Me.Refresh()
         Next
         Me.Refresh()
