@@ -47,9 +47,11 @@ Partial Public Class Setup
         End If
 
         If My.Computer.FileSystem.FileExists(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg") = True Then
-            ' Image.FromFile keeps logo.jpg open while the image is in use, so the file cannot be
-            ' replaced while it is shown.
-            pboxlogo.Image = Image.FromFile(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg")
+            ' The image is copied from a stream that is closed at once, so logo.jpg stays free to
+            ' be replaced while it is shown.
+            Using fsLogo As New IO.FileStream(RutaMain.ToString & EmpFolder & "Servicios\logo.jpg", IO.FileMode.Open, IO.FileAccess.Read), imgLogo As Image = Image.FromStream(fsLogo)
+                pboxlogo.Image = New Bitmap(imgLogo)
+            End Using
         End If
 
         Me.Location = New Point(2, 4)
@@ -113,17 +115,18 @@ Partial Public Class Setup
         btncancel.Visible = truep
     End Sub
     Private Sub butsavec_Click(sender As Object, e As EventArgs) Handles butsavec.Click
-        ' All five counters must pass IsNumeric. The first one that fails stops the save, and
-        ' nothing is written.
-        If Not IsNumeric(txtr1.Text) Then
+        ' All five counters must parse as whole numbers. The first one that fails stops the save,
+        ' and nothing is written.
+        Dim nCorre As Long
+        If Not Long.TryParse(txtr1.Text, nCorre) Then
             MsgBox("Existe un valor numerico incorrecto" & vbCrLf & "¡Solo numeros enteros!", MsgBoxStyle.Exclamation, "Numero invalido")
-        ElseIf Not IsNumeric(txtr2.Text) Then
+        ElseIf Not Long.TryParse(txtr2.Text, nCorre) Then
             MsgBox("Existe un valor numerico incorrecto" & vbCrLf & "¡Solo numeros enteros!", MsgBoxStyle.Exclamation, "Numero invalido")
-        ElseIf Not IsNumeric(txtr3.Text) Then
+        ElseIf Not Long.TryParse(txtr3.Text, nCorre) Then
             MsgBox("Existe un valor numerico incorrecto" & vbCrLf & "¡Solo numeros enteros!", MsgBoxStyle.Exclamation, "Numero invalido")
-        ElseIf Not IsNumeric(txtr4.Text) Then
+        ElseIf Not Long.TryParse(txtr4.Text, nCorre) Then
             MsgBox("Existe un valor numerico incorrecto" & vbCrLf & "¡Solo numeros enteros!", MsgBoxStyle.Exclamation, "Numero invalido")
-        ElseIf Not IsNumeric(txtr5.Text) Then
+        ElseIf Not Long.TryParse(txtr5.Text, nCorre) Then
             MsgBox("Existe un valor numerico incorrecto" & vbCrLf & "¡Solo numeros enteros!", MsgBoxStyle.Exclamation, "Numero invalido")
         Else
 
@@ -457,8 +460,8 @@ Partial Public Class Setup
 
         ' The list is rebuilt from GetRecibType so that its items are the exact texts DevRecibType
         ' expects.
-        cmbrecibomodel.Items.Clear()
         Dim si As String = cmbrecibomodel.Text
+        cmbrecibomodel.Items.Clear()
         For i As Integer = 0 To 1
             cmbrecibomodel.Items.Add(GetRecibType(i))
         Next
