@@ -80,8 +80,11 @@ Partial Public Class Setup
                 ' Image.FromFile keeps the chosen file open while the preview holds the image. A
                 ' 150 by 150 copy is written to Servicios\logo1.jpg, and if that fails the preview
                 ' is cleared.
+                Dim imgAnterior As Image = pboxlogo.Image
                 pboxlogo.Image = Image.FromFile(opl1.FileName)
+                If imgAnterior IsNot Nothing Then imgAnterior.Dispose()
                 If CambiarImagePr(opl1.FileName, 150, 150, RutaMain.ToString & EmpFolder & "Servicios\logo1.jpg") = False Then
+                    pboxlogo.Image.Dispose()
                     pboxlogo.Image = Nothing
                 End If
             End If
