@@ -199,11 +199,12 @@ Public Class dPdf
 
                 directCb.ShowTextAligned(PdfContentByte.ALIGN_RIGHT, MontoFila, ancho - 130, py, 0)
                 directCb.ShowTextAligned(PdfContentByte.ALIGN_RIGHT, dgv.Item(3, i).Value, ancho - 30, py, 0)
-                ' Page break once a row lands at or below y 150, the fixed height where the footer
-                ' starts, so the item list does not run into the legend and totals. The text block
+                ' Page break once a row lands within one row step (9 points) of y 150, the fixed
+                ' height where the footer starts, so the item list does not run into the legend
+                ' and totals. The text block
                 ' is closed before NewPage and reopened after it, and the whole header is redrawn
                 ' so every page carries the company, period, control number and page count.
-                If py > 150 Then
+                If py - 9 > 150 Then
                 Else
                     py = py - 30
                     directCb.SetFontAndSize(bf_helvetica, 8)
