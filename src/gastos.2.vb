@@ -105,6 +105,7 @@ Partial Public Class gastos
             ' This option is always the last item and comes after every account row.
             cmbgastos.Items.Add("¡Personalizar la Cuenta!")
 
+            CN_Close(CoN)
             Return True
 
         Catch ex As Exception
