@@ -107,14 +107,16 @@ Partial Public Class gastos
 
 
                     Next
-                    CN_Close(CoN)
                 End If
+                CN_Close(CoN)
                 ' This runs even when no rows come back, so the total resets to 0.00 and the count
                 ' to 0.
                 hISTORICO_SUMA()
+                ListarGastos = True
 
             Catch ex As Exception
                 CN_Close(CoN)
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Gastos / Servicios")
             End Try
         End If
         Return ListarGastos
@@ -207,7 +209,8 @@ Partial Public Class gastos
             If sfStock.ShowDialog = DialogResult.OK Then
                 If ExportarReporteS(Dbcompra, lblopcione.Text, sfStock.FileName, "") = True Then
                     MsgBox("¡Exportado satisfactoriamente!", MsgBoxStyle.Information, "Reporte exportado")
-
+                Else
+                    MsgBox("Imposible Exportar archivo", MsgBoxStyle.Exclamation, "Reporte exportado")
                 End If
             End If
         Catch ex As Exception
