@@ -93,6 +93,7 @@ Partial Public Class gastos
                 End If
 
                 TabControl1.SelectTab(1)
+                FindgastoL = True
             End If
             ' The connection is closed on both paths, and any error is swallowed.
             CN_Close(CoN)
