@@ -56,10 +56,10 @@ Partial Module modmain
 
         Dim lee1 As New Correo
         Dim MoldSpre As String = "/~//~/"
-        ' The two extra separators add empty trailing fields, so a block that stops before UDBMN,
-        ' PSDBM or PDFRE still yields empty values for them.
+        ' The two extra separators add empty trailing fields, so a block that stops before PSDBM
+        ' or PDFRE still yields empty values for them. A shorter block loads nothing.
         Dim Main() As String = Split(Empres(Prefer) & MoldSpre, "/~/")
-        If UBound(Main) > 13 Then
+        If UBound(Main) > 15 Then
             ' Values are taken by position. Each KEY= prefix is only stripped, never checked, so
             ' the lines of a block must keep this order. Index 0 is not used.
             AsiggDats(Replace(Main(1), "NAME=", ""), Replace(Main(3), "SERVER=", ""), Replace(Main(4), "DBASE=", ""), Replace(Main(10), "PATH4=", ""), lee1.DesEncriptarCadena(Replace(Main(5), "PASSDB=", "")), Replace(Main(6), "PATH1=", ""), Replace(Main(11), "PATH5=", ""), Replace(Main(7), "PATH2=", ""), Replace(Main(8), "PATH3=", ""), Replace(Main(12), "PATH6=", ""), Val(Replace(Main(13), "TASK=", "")), Val(Replace(Main(2), "TYPE=", "")), lee1.DesEncriptarCadena(Replace(Main(14), "UDBMN=", "")), lee1.DesEncriptarCadena(Replace(Main(15), "PSDBM=", "")), Replace(Main(16), "PDFRE=", ""))
@@ -147,7 +147,10 @@ Partial Module modmain
         If IMGNAME = Nothing Or UBICACIONsAVED = Nothing Then Return False
         ' Loading happens before the Try, so a missing or unreadable source file throws to the
         ' caller.
-        Dim Bmap As New Bitmap(Image.FromFile(IMGNAME))
+        Dim Bmap As Bitmap
+        Using ImgOrig As Image = Image.FromFile(IMGNAME)
+            Bmap = New Bitmap(ImgOrig)
+        End Using
         Dim anchoN As Integer = ancho
         Dim AltoN As Integer = alto
 
@@ -155,7 +158,7 @@ Partial Module modmain
         Dim GImage As Graphics = Graphics.FromImage(newbmpAV)
         Try
             Dim XxD, YxD, WwD, HhD As Integer
-            If Bmap.Width > Bmap.Height Then
+            If CLng(Bmap.Width) * alto > CLng(Bmap.Height) * ancho Then
                 ' Fits the source inside ancho x alto, keeping its aspect ratio, and centres it on
                 ' white. Example: 800x400 into 200x200 gives a 200x100 picture drawn at Y = 100 -
                 ' 50 = 50.
@@ -177,6 +180,9 @@ Partial Module modmain
             newbmpAV.Dispose()
             Return True
         Catch ex As Exception
+            Bmap.Dispose()
+            GImage.Dispose()
+            newbmpAV.Dispose()
             MsgBox(ex.Message)
             Return False
         End Try
@@ -197,7 +203,7 @@ Partial Module modmain
         PtsDec = Val(InStr(1, valueR.ToString, ","))
         If PtsDec > 0 Then
             cadFina = Mid(valueR, 1, PtsDec - 1)
-            vaDeci = Mid(valueR, PtsDec + 1, 2)
+            vaDeci = Left(Mid(valueR, PtsDec + 1, 2) & "0", 2)
             valueR = Val(cadFina)
         End If
         Dim Value As Double = CDbl(valueR)
