@@ -69,7 +69,7 @@ Partial Module modmain
             Try
                 If My.Computer.FileSystem.DirectoryExists(RutaLocal.ToString & "Data\") Then My.Computer.FileSystem.MoveDirectory(RutaLocal.ToString & "Data\", RutaLocal.ToString & EmpFolder & "Data\", True)
                 If My.Computer.FileSystem.DirectoryExists(RutaLocal.ToString & "Resources\") Then My.Computer.FileSystem.MoveDirectory(RutaLocal.ToString & "Resources\", RutaLocal.ToString & EmpFolder & "Resources\", True)
-                If My.Computer.FileSystem.FileExists(RutaLocal.ToString & "Resources\logo.jpg") Then My.Computer.FileSystem.CopyFile(RutaLocal.ToString & "logo.jpg", RutaLocal.ToString & EmpFolder & "Servicios\logo.jpg", True)
+                If My.Computer.FileSystem.FileExists(RutaLocal.ToString & EmpFolder & "Resources\logo.jpg") Then My.Computer.FileSystem.CopyFile(RutaLocal.ToString & EmpFolder & "Resources\logo.jpg", RutaLocal.ToString & EmpFolder & "Servicios\logo.jpg", True)
             Catch ex As Exception
             End Try
         End If
@@ -183,14 +183,14 @@ Partial Module modmain
 
     Friend Function My_Formati(ByVal elvalor As Double, ByVal enumdec As Short, Optional ByVal ef As Short = 0) As String
         Dim Lstrd As String
-        ' The value is rounded to decTot places, with midpoints going to even. Example, with
-        ' decTot 2: 1234.567 gives "1234.57" when ef is 0, or "1,234.57" with grouping, using the
+        ' The value is rounded to enumdec places, with midpoints going to even. Example, with
+        ' enumdec 2: 1234.567 gives "1234.57" when ef is 0, or "1,234.57" with grouping, using the
         ' current culture's separators.
-        Dim ka As Double = Math.Round(elvalor, decTot)
+        Dim ka As Double = Math.Round(elvalor, enumdec)
         If ef = 0 Then
-            Lstrd = "0." & StrDup(decTot, "0")
+            Lstrd = "0." & StrDup(enumdec, "0")
         Else
-            Lstrd = "#,##0." & StrDup(decTot, "0")
+            Lstrd = "#,##0." & StrDup(enumdec, "0")
         End If
         My_Formati = Format(ka, Lstrd)
     End Function
