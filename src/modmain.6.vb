@@ -96,7 +96,7 @@ Partial Module modmain
                        hmens & "," & PrepararMontosDBLparaDB(htasacambio) & ");", 1) Then
             Return True
         Else
-            If hcuota > 0 Then CrearVarios("UPDATE planalquila set acheck=acheck+1 where acontid=" & hcontrato & ";", 0)
+            If hcuota > 0 Then CrearVarios("UPDATE planalquila set acheck=acheck-1 where acontid=" & hcontrato & ";", 0)
             Return False
         End If
 
@@ -157,7 +157,7 @@ Partial Module modmain
 
             Dim StbyMstatus As Double = Val(MyData.Rows(0).Item("mstatus").ToString)
             If StbyMstatus <> 2 Then
-                Exit Function
+                CN_Close(CoN) : Exit Function
             End If
 
             Dim StbyFondo As Double = My_Formati(Reemplazardecimales(MyData.Rows(0).Item("mfondo").ToString), decTot, 1)
