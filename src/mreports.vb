@@ -36,6 +36,7 @@ Public Class mreports
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Exportar")
         End Try
     End Sub
 
@@ -136,7 +137,7 @@ Public Class mreports
                                               dbhResult(5, app).Value, dbhResult(6, app).Value, dbhResult(7, app).Value, dbhResult(8, app).Value, dbhResult(9, app).Value,
                                               dbhResult(10, app).Value, dbhResult(11, app).Value, dbhResult(12, app).Value, dbhResult(13, app).Value, dbhResult(14, app).Value,
                                               Format(CDbl(dbhResult(15, app).Value), "#,##0.00"), Format(CDbl(dbhResult(16, app).Value), "#,##0.00"), dbhResult(17, app).Value,
-                                              dbhResult(2, app).Value, dbhResult(18, app).Value, dbhResult(19, app).Value, dbhResult(20, app).Value, dbhResult(21, app).Value,
+                                              dbhResult(18, app).Value, dbhResult(19, app).Value, dbhResult(20, app).Value, dbhResult(21, app).Value,
                                               dbhResult(22, app).Value, dbhResult(23, app).Value, dbhResult(24, app).Value, dbhResult(25, app).Value, dbhResult(26, app).Value)
                             'sumando los Datos
                             App1(0) += dbhResult(11, app).Value
