@@ -171,6 +171,7 @@ Public Class tpay_cards
         Dim nmonto As Double = 0
         If IsNumeric(txtc1.Text) Then nmonto = CDbl(txtc1.Text)
         MoneyCalcular(nmonto, cmbmoneda.Text)
+        txtc1.Tag = lblelmontobs.Text
         If nmonto > 0 Then btnagree.Enabled = True
     End Sub
 
@@ -216,6 +217,7 @@ Public Class tpay_cards
         If db1.Rows.Count = 1 Then
             db1.Rows.Clear()
             lbltotalTarjetas.Text = 0
+            lblFull0.Text = 0 : lblFull1.Text = 0 : lblFull2.Text = 0
         Else
             db1.Rows.RemoveAt(slrow)
             SumaTrans()
@@ -243,6 +245,7 @@ Public Class tpay_cards
         If db1.Rows.Count = 1 Then
             db1.Rows.Clear()
             lbltotalTarjetas.Text = 0
+            lblFull0.Text = 0 : lblFull1.Text = 0 : lblFull2.Text = 0
         Else
             db1.Rows.RemoveAt(slrow)
             SumaTrans()
@@ -277,14 +280,14 @@ Public Class tpay_cards
         hacer()
     End Sub
     ''' <summary>
-    ''' When CerrarsiFalta is 1, a positive cards total must equal masmount exactly. Less is
-    ''' rejected here, and more is rejected below. A zero total is accepted and clears the card
-    ''' fields on the payment form. PagadoTot is not counted in these checks.
+    ''' When CerrarsiFalta is 1, a positive cards total plus PagadoTot must reach masmount. Less
+    ''' is rejected here, and a cards total above masmount is rejected below. A zero total is
+    ''' accepted and clears the card fields on the payment form.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If CDbl(lbltotalTarjetas.Text) <= 0 Then lbltotalTarjetas.Text = 0
         If CerrarsiFalta = 1 Then
-            If CDbl(lbltotalTarjetas.Text) > 0 And CDbl(lbltotalTarjetas.Text) < masmount Then
+            If CDbl(lbltotalTarjetas.Text) > 0 And (CDbl(lbltotalTarjetas.Text) + PagadoTot) < masmount Then
                 MsgBox("El Valor total debe ser igual a " & My_Formati(masmount, decTot, 1), vbExclamation, "Valor inferior al Total")
                 Exit Sub
             End If
@@ -367,7 +370,7 @@ Public Class tpay_cards
             ' typed in the chosen currency.
             db1.Rows.Add(cmbcards.Text, My_Formati(CDbl(lblelmontobs.Text), decTot, 1), txtref.Text, lblaprueba.Text, "", cmbmoneda.Text, My_Formati(CDbl(txtc1.Text), decTot, 1))
             txtref.Text = ""
-            cmbcards.Text = ""
+            If TipoCard = 1 Then cmbcards.Text = ""
             lblaprueba.Text = ""
             txtc1.Text = ""
             lblelmontobs.Text = 0
@@ -453,7 +456,7 @@ Public Class tpay_cards
         SifuncVpos = False
         tlvpos.Enabled = False
         txtref.Enabled = True
-        If TipoCard = 0 Then cmbcards.Enabled = True
+        cmbcards.Enabled = True
         MsgBox("¡Desactivado el enlace de cobro a la plataforma Vpos!", vbInformation, "Enlace Vpos desactivado")
     End Sub
 
