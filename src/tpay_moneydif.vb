@@ -214,8 +214,8 @@ Public Class tpay_moneydif
 		If CDbl(lbltotalotros.Text) <= 0 Then lbltotalotros.Text = 0
 		If CerrarsiFalta = 1 Then
 			' Shortfall is only checked when some lines exist; an empty list passes. The check
-			' compares this dialog's total alone against the amount due.
-			If CDbl(lbltotalotros.Text) > 0 And CDbl(lbltotalotros.Text) < masmount Then
+			' compares this dialog's total plus the amount paid elsewhere against the amount due.
+			If CDbl(lbltotalotros.Text) > 0 And (CDbl(lbltotalotros.Text) + PagadoTot) < masmount Then
 				MsgBox("El Valor total debe ser igual a " & My_Formati(masmount, decTot, 1), MsgBoxStyle.Exclamation, "Valor inferior al Total")
 				Exit Sub
 			End If
