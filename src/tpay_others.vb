@@ -347,6 +347,7 @@ Public Class tpay_others
         If db1.Rows.Count = 1 Then
             db1.Rows.Clear()
             lbltotalotros.Text = 0
+            lblFull0.Text = 0 : lblFull1.Text = 0 : lblFull2.Text = 0
         Else
             db1.Rows.RemoveAt(slrow)
             SumaTrans()
@@ -364,6 +365,7 @@ Public Class tpay_others
         cmbmedio.Text = db1.Item(5, slrow).Value
         cmbmoneda.Text = db1.Item(6, slrow).Value
         txtc1.Text = db1.Item(7, slrow).Value
+        txtc1.Tag = db1.Item(4, slrow).Value
         If Val(lblidbanco1.Text) > 0 And cmbcuenta1.Enabled Then
             cmbcuenta1.Text = ""
             Try
@@ -388,6 +390,7 @@ Public Class tpay_others
         If db1.Rows.Count = 1 Then
             db1.Rows.Clear()
             lbltotalotros.Text = 0
+            lblFull0.Text = 0 : lblFull1.Text = 0 : lblFull2.Text = 0
         Else
             db1.Rows.RemoveAt(slrow)
             SumaTrans()
@@ -422,9 +425,9 @@ Public Class tpay_others
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If lbltotalotros.Text <= 0 Then lbltotalotros.Text = 0
         If CerrarsiFalta = 1 Then
-            ' In mode 1, only a nonzero total below the amount due is refused. A total of 0 may
-            ' still leave.
-            If lbltotalotros.Text > 0 And lbltotalotros.Text < masmount Then
+            ' In mode 1, only a nonzero total that, with earlier payments, stays below the amount
+            ' due is refused. A total of 0 may still leave.
+            If lbltotalotros.Text > 0 And (lbltotalotros.Text + PagadoTot) < masmount Then
                 MsgBox("El Valor total en " & cmbmedio.Text & " debe ser igual a " & My_Formati(masmount, decTot, 1), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Valor inferior al Total") : Exit Sub
             End If
         End If
