@@ -10,9 +10,9 @@ Public Class PagoCtrl
         Dim MntoFac As String = "+"
         Dim Concept As String = ""
         Dim LaDifePago2 As Integer = 0
-        Dim DocTypeMovetono3store As String = ""
+        Dim TipoDocProtocolo As String = ""
         Dim Movimientores As Integer = 1
-        Dim MameNewMınstorsor As Boolean = False
+        Dim GuardarProtocolo As Boolean = False
         Dim indexlbi As Short = 0
         If CDbl(lblpagado.Text) <= 0.0 Then Exit Sub
         Dim MedioPago As Short = 0
@@ -93,8 +93,8 @@ Public Class PagoCtrl
                 siprocesempi = True
 
                 'caja propiadades
-                DocTypeMovetono3store = "PAG"
-                MameNewMınstorsor = True
+                TipoDocProtocolo = "PAG"
+                GuardarProtocolo = True
                 If chkrecibo.CheckState = CheckState.Checked Then RecibosTodos("INGRESO por Pago de Recibo(s) " & vbTab & lbllocalid.Text & vbTab & Inmuebles.txtnombreprop.Text & vbTab & Inmuebles.txtrifprop.Text & vbTab & txtndoc.Text & vbTab & txtdeudainicia.Text & vbTab & txtfecha.Text & vbTab & lblfinal.Text & vbTab & lblpagado.Text & vbTab & lblpgo.Text & " (" & Replace(DetallePagar, "'", "") & ")")
                 Inmuebles.FindInmuebles(CInt(lbllocalid.Text)) 'recargar las fichas
             End If
@@ -130,8 +130,8 @@ Public Class PagoCtrl
                 siprocesempi = True
 
                 'caja propiadades
-                DocTypeMovetono3store = "PAG"
-                MameNewMınstorsor = True
+                TipoDocProtocolo = "PAG"
+                GuardarProtocolo = True
                 If chkrecibo.CheckState = CheckState.Checked Then RecibosTodos("INGRESO por Pago de Deuda(s) " & vbTab & lbllocalid.Text & vbTab & Inmuebles.txtnombreprop.Text & vbTab & Inmuebles.txtrifprop.Text & vbTab & txtndoc.Text & vbTab & txtdeudainicia.Text & vbTab & txtfecha.Text & vbTab & lblfinal.Text & vbTab & lblpagado.Text & vbTab & lblpgo.Text & " (" & Replace(DetallePagar, "'", "") & ")")
                 Inmuebles.FindInmuebles(CInt(lbllocalid.Text)) 'recargar las fichas
             End If
@@ -149,8 +149,8 @@ Public Class PagoCtrl
                 siprocesempi = True
 
                 'caja propiadades
-                DocTypeMovetono3store = "PAG"
-                MameNewMınstorsor = True
+                TipoDocProtocolo = "PAG"
+                GuardarProtocolo = True
                 If chkrecibo.CheckState = CheckState.Checked Then RecibosTodos("INGRESO Por Pago Adelantado (Aumento de Saldo a Favor)" & vbTab & lbllocalid.Text & vbTab & Propietarios.txtnombre.Text & vbTab & Propietarios.txtrif.Text & vbTab & txtndoc.Text & vbTab & txtdeudainicia.Text & vbTab & txtfecha.Text & vbTab & lblfinal.Text & vbTab & lblpagado.Text & vbTab & lblpgo.Text & " (" & Replace(DetallePagar, "'", "") & ")")
                 Propietarios.FindPropiertarios(lbllocalid.Text, 0)
 
@@ -215,8 +215,8 @@ Public Class PagoCtrl
             siprocesempi = True
 
             'caja propiadades
-            DocTypeMovetono3store = "PAG"
-            MameNewMınstorsor = True
+            TipoDocProtocolo = "PAG"
+            GuardarProtocolo = True
             If chkrecibo.CheckState = CheckState.Checked Then RecibosTodos("INGRESO por Pago de Cuota(s) " & vbTab & lbllocalid.Text & vbTab & ContratosAct.lblnameinquilino.Text & vbTab & ContratosAct.lblrifinquilino.Text & vbTab & txtndoc.Text & vbTab & txtdeudainicia.Text & vbTab & txtfecha.Text & vbTab & lblfinal.Text & vbTab & lblpagado.Text & vbTab & lblpgo.Text & " (" & Replace(DetallePagar, "'", "") & ")")
             ContratosAct.FindContratos(CInt(lbllocalid.Text)) 'recargar las fichas
         ElseIf LBLTIPO.Text = "EGRESO POR PAGO GASTO" Then
@@ -240,8 +240,8 @@ Public Class PagoCtrl
                 Movimientores = 2
                 siprocesempi = True
 
-                DocTypeMovetono3store = "SAL"
-                MameNewMınstorsor = True
+                TipoDocProtocolo = "SAL"
+                GuardarProtocolo = True
                 indexlbi = 1
                 gastos.FindgastoL(txtndoc.Text)
                 If chkrecibo.CheckState = CheckState.Checked Then RecibosTodos("PAGO DE GASTO # " & txtndoc.Text & vbTab & lbllocalid.Text & vbTab & gastos.txtprov.Text & vbTab & gastos.txtrifprov.Text & vbTab & txtndoc.Text & vbTab & txtdeudainicia.Text & vbTab & txtfecha.Text & vbTab & lblfinal.Text & vbTab & lblpagado.Text & vbTab & lblpgo.Text & " (" & Replace(DetallePagar, "'", "") & ")")
@@ -288,8 +288,8 @@ Public Class PagoCtrl
             If lbldet_especial.Text.Length > 5 And CDbl(lblespecial.Text) > 0.0 Then
                 ADD_OtherMoneyReport(lbldet_especial.Text, MntoFac, CDbl(lblespecial.Text), Concept)
             End If
-            If MameNewMınstorsor Then
-                MakePagoProtocolsNew(indexlbi, LaDifePago2, DocTypeMovetono3store)
+            If GuardarProtocolo Then
+                MakePagoProtocolsNew(indexlbi, LaDifePago2, TipoDocProtocolo)
             End If
         End If
         Me.Close()
