@@ -1,6 +1,6 @@
 Public Class PagoCtrl
     Dim sipalivvoscobro As Boolean = False
-    Dim bralania As New Prod_listados
+    Dim listados As New Prod_listados
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.Close()
         Me.Dispose()
@@ -320,14 +320,14 @@ Public Class PagoCtrl
     End Sub
 
     Sub RellenarBotonesText()
-        btncash.Text = "&" & bralania.DevMedioPagoSTR(1)
-        btndebit.Text = "&" & bralania.DevMedioPagoSTR(2)
-        btnvisa.Text = "&" & bralania.DevMedioPagoSTR(3)
-        btnothers.Text = "&" & bralania.DevMedioPagoSTR(4)
-        btnespecial.Text = "&" & bralania.DevMedioPagoSTR(5)
-        btncheque.Text = "&" & bralania.DevMedioPagoSTR(6)
-        btnsaldo.Text = "&" & bralania.DevMedioPagoSTR(7)
-        btnrettax.Text = "&" & bralania.DevMedioPagoSTR(8)
+        btncash.Text = "&" & listados.DevMedioPagoSTR(1)
+        btndebit.Text = "&" & listados.DevMedioPagoSTR(2)
+        btnvisa.Text = "&" & listados.DevMedioPagoSTR(3)
+        btnothers.Text = "&" & listados.DevMedioPagoSTR(4)
+        btnespecial.Text = "&" & listados.DevMedioPagoSTR(5)
+        btncheque.Text = "&" & listados.DevMedioPagoSTR(6)
+        btnsaldo.Text = "&" & listados.DevMedioPagoSTR(7)
+        btnrettax.Text = "&" & listados.DevMedioPagoSTR(8)
     End Sub
     Sub CargarProfilePagos(Elperfil As String)
         btncash.Enabled = (DevuelveParametroCobroyPago(1, Elperfil) <> 0)
@@ -450,7 +450,7 @@ Public Class PagoCtrl
             '---------------------------------------------------------
             'efectivo
             '---------------------------------------------------------
-            checkpaid.GetInfoPaid(ilo, 1, False, "", CDbl(lblcash.Text), bralania.DevMedioPagoSTR(1)) 'efectivo
+            checkpaid.GetInfoPaid(ilo, 1, False, "", CDbl(lblcash.Text), listados.DevMedioPagoSTR(1)) 'efectivo
             checkpaid.ShowDialog()
             '---------------------------------------------------------
         ElseIf ilo = 1 Then
@@ -465,30 +465,30 @@ Public Class PagoCtrl
             '---------------------------------------------------------
             'saldo a favor
             '---------------------------------------------------------
-            checkpaid.GetInfoPaid(ilo, 1, False, CStr(lblsaldofav.Tag), CDbl(lblsaldofav.Text), bralania.DevMedioPagoSTR(7)) 'credit note
+            checkpaid.GetInfoPaid(ilo, 1, False, CStr(lblsaldofav.Tag), CDbl(lblsaldofav.Text), listados.DevMedioPagoSTR(7)) 'credit note
             checkpaid.ShowDialog()
         ElseIf ilo = 7 Then
             '---------------------------------------------------------
             'chequeos
             '---------------------------------------------------------
-            lblpgo.Text = bralania.DevMedioPagoSTR(6)
+            lblpgo.Text = listados.DevMedioPagoSTR(6)
             tpay_cheque.SerieAccionesLocales(2, 0, CDbl(lblfinal.Text), CDbl(lblpagado.Text), lbldet_cheques.Text)
             tpay_cheque.ShowDialog()
         ElseIf ilo = 8 Then
             '---------------------------------------------------------
             'transs
             '---------------------------------------------------------
-            lblpgo.Text = bralania.DevMedioPagoSTR(4)
+            lblpgo.Text = listados.DevMedioPagoSTR(4)
             tpay_others.SerieAcciLocalDepTrans(Me.Name, 0, CDbl(lblfinal.Text), CDbl(lblpagado.Text), lbldet_otrospagos.Text, LBLTIPO.Text, Vmone1, Vmone2)
             tpay_others.ShowDialog()
         ElseIf ilo = 9 Then
             '---------------------------------------------------------
             'reteniciones
             '---------------------------------------------------------
-            checkpaid.GetInfoPaid(ilo, 1, False, CStr(lblreteniva.Tag), CDbl(lblreteniva.Text), bralania.DevMedioPagoSTR(8)) 'ret ica
+            checkpaid.GetInfoPaid(ilo, 1, False, CStr(lblreteniva.Tag), CDbl(lblreteniva.Text), listados.DevMedioPagoSTR(8)) 'ret ica
             checkpaid.ShowDialog()
         ElseIf ilo = 11 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(5)
+            lblpgo.Text = listados.DevMedioPagoSTR(5)
             tpay_moneydif.SerieAcciLocalDepTrans(2, 0, CDbl(lblfinal.Text), CDbl(lblpagado.Text), lbldet_especial.Text, 0)
             tpay_moneydif.ShowDialog()
         End If
@@ -499,44 +499,44 @@ Public Class PagoCtrl
         lblpgo.BackColor = Color.Gray
         Dim cantpagos As Integer = 0
         If CDbl(lblcash.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(1)
+            lblpgo.Text = listados.DevMedioPagoSTR(1)
             cantpagos += 1
         End If
         If CDbl(lbltdebit.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(2)
+            lblpgo.Text = listados.DevMedioPagoSTR(2)
             cantpagos += 1
         End If
         If CDbl(lbltcredit.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(3)
+            lblpgo.Text = listados.DevMedioPagoSTR(3)
             cantpagos += 1
         End If
         If CDbl(lblotros.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(4)
+            lblpgo.Text = listados.DevMedioPagoSTR(4)
             cantpagos += 1
         End If
         If CDbl(lblespecial.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(5)
+            lblpgo.Text = listados.DevMedioPagoSTR(5)
             cantpagos += 1
         End If
         If CDbl(lblcheque.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(6)
+            lblpgo.Text = listados.DevMedioPagoSTR(6)
             cantpagos += 1
         End If
         If CDbl(lblsaldofav.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(7)
+            lblpgo.Text = listados.DevMedioPagoSTR(7)
             cantpagos += 1
         End If
         If CDbl(lblreteniva.Text) > 0.0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(8)
+            lblpgo.Text = listados.DevMedioPagoSTR(8)
             cantpagos += 1
         End If
         If cantpagos = 0 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(20)
+            lblpgo.Text = listados.DevMedioPagoSTR(20)
             lblpgo.BackColor = Color.Red
         ElseIf cantpagos > 1 Then
-            lblpgo.Text = bralania.DevMedioPagoSTR(10)
+            lblpgo.Text = listados.DevMedioPagoSTR(10)
         End If
-        lblpgo.Tag = bralania.DevMedioPagpINT(lblpgo.Text)
+        lblpgo.Tag = listados.DevMedioPagpINT(lblpgo.Text)
         Dim sumta As Double = (CDbl(lblcash.Text) + CDbl(lbltdebit.Text) + CDbl(lbltcredit.Text) + CDbl(lblsaldofav.Text) + CDbl(lblcheque.Text) + CDbl(lblotros.Text) + CDbl(lblreteniva.Text) + CDbl(lblespecial.Text))
         lblpagado.Text = My_Formati((sumta), decTot, 1)
         InformaCambioOtrasMonedas()
