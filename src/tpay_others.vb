@@ -54,7 +54,7 @@ Public Class tpay_others
             ' AddListBansk must run first so the preloaded rows count toward the remainder. For
             ' example, monto 100, yapagado 30 and a list total of 20 give 50.
             txtc1.Text = monto - (yapagado + lbltotalotros.Text)
-            ' Tag keeps the remaining amount in the base currency. Aleale divides it by the rate
+            ' Tag keeps the remaining amount in the base currency. CambiarMoneda divides it by the rate
             ' whenever another currency is chosen.
             txtc1.Tag = txtc1.Text
         Else
@@ -263,7 +263,7 @@ Public Class tpay_others
         lblidbanco1.Text = loDato(0)
         lblbanco1.Text = loDato(1)
         lblcta1.Text = loDato(2)
-        ' The account's currency drives cmbmoneda. Aleale then reconverts the pending amount and
+        ' The account's currency drives cmbmoneda. CambiarMoneda then reconverts the pending amount and
         ' loads the matching rate.
         lblmonedacuenta.Text = Trim(loDato(3))
         lblins1.Text = Val(Trim(loDato(4)))
@@ -281,7 +281,7 @@ Public Class tpay_others
         ' values are above zero.
         If Val(lblins1.Text) > 0 Then cmbmedio.Items.Add("Pago Movil")
         If Val(lblins2.Text) > 0 Then cmbmedio.Items.Add("Huella Digital")
-        Aleale()    'cambiando de moneda...
+        CambiarMoneda()    'cambiando de moneda...
         Istok() : txtc1.Focus()
     End Sub
 
@@ -523,10 +523,10 @@ Public Class tpay_others
 
     Private Sub cmbmoneda_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbmoneda.SelectedIndexChanged
         If cmbmoneda.Focused = False Then Exit Sub          'fue un cambio desde codigo no actuamos
-        Aleale()
+        CambiarMoneda()
     End Sub
 
-    Public Sub Aleale()
+    Public Sub CambiarMoneda()
         Dim Ultomonto As Double = 0
         If IsNumeric(txtc1.Tag) Then Ultomonto = txtc1.Tag
         If cmbmoneda.Text = Mone.ToString Then
