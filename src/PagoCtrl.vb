@@ -227,7 +227,7 @@ Public Class PagoCtrl
             End If
             'aplicar aumento lista de gastos
             Dim AbonoProcesado As Boolean = False
-            If CrearVarios("UPDATE listagastos SET gpagado=gpagado + " & Replace(CDbl(lblpagado.Text), ",", ".") & " WHERE gref='" & Replace(txtndoc.Text, "'", "''") & "';", 0) Then
+            If CrearVarios("UPDATE listagastos SET gpagado=gpagado + " & Replace(CDbl(lblpagado.Text), ",", ".") & " WHERE gref='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(txtndoc.Text) & "';", 0) Then
                 AbonoProcesado = True
             Else
                 AbonoProcesado = False
@@ -250,7 +250,7 @@ Public Class PagoCtrl
             End If
         ElseIf LBLTIPO.Text = "PRESTAMO A EMPLEADO" Then
             'vamos a actualizar en la ficha del empleado
-            If CrearVarios("Update employes Set emdeudaactual = emdeudaactual + " & Replace(Math.Round(CDbl(lblpagado.Text), decTot), ",", ".") & ", emfechafalta ='" & Replace(txtemite.Text, "'", "''") & "' where emrif ='" & Replace(empleados.txtrif.Text, "'", "''") & "';", 0) Then
+            If CrearVarios("Update employes Set emdeudaactual = emdeudaactual + " & Replace(Math.Round(CDbl(lblpagado.Text), decTot), ",", ".") & ", emfechafalta ='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(txtemite.Text) & "' where emrif ='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(empleados.txtrif.Text) & "';", 0) Then
                 MsgBox("¡Deuda aumentada Satisfactoriamente!", MsgBoxStyle.Information, "Vales y Prestamos")
                 MntoFac = "-"
                 Concept = " Prestamo a Empleado " & empleados.txtrif.Text & "-" & Microsoft.VisualBasic.Left(empleados.txtnombre.Text, 7) & "..."
@@ -265,7 +265,7 @@ Public Class PagoCtrl
                 MsgBox("¡El pago no puede ser mayor que la deuda!", vbExclamation, "Pagos y Cobros")
                 Exit Sub
             End If
-            If CrearVarios("Update employes Set emdeudaactual = emdeudaactual - " & Replace(Math.Round(CDbl(lblpagado.Text), decTot), ",", ".") & " where emrif ='" & Replace(empleados.txtrif.Text, "'", "''") & "';", 0) Then
+            If CrearVarios("Update employes Set emdeudaactual = emdeudaactual - " & Replace(Math.Round(CDbl(lblpagado.Text), decTot), ",", ".") & " where emrif ='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(empleados.txtrif.Text) & "';", 0) Then
                 MsgBox("¡Pago o Abono Registrado Satisfactoriamente!", MsgBoxStyle.Information, "Abono a Vales y Prestamos")
                 MntoFac = "+"
                 Concept = " Abono a deuda Empleado " & empleados.txtrif.Text & "-" & Microsoft.VisualBasic.Left(empleados.txtnombre.Text, 7) & "..."
