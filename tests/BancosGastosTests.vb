@@ -145,6 +145,10 @@ Public Class BancosGastosTests
         Assert.Equal("3", Valor("SELECT gnota FROM listagastos"))
         g.FindgastoL(Valor("SELECT gref FROM listagastos"))
         Assert.Equal("Otros", g.cmbtipodoc.Text)
+        g.tledit.PerformClick()
+        g.txttotal1.Text = "100"
+        Responder(Sub() g.tlsave.PerformClick())
+        Assert.Equal("100", Valor("SELECT gpagado FROM listagastos"))
         g.Close()
     End Sub
 
