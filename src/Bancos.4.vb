@@ -156,29 +156,33 @@ Partial Public Class Bancos
                     End If
 
                     Dim idx As Short = 0
-                    If Strings.Left(LastDe, 5) = "1Valo" Then
+                    If Strings.Left(LastDe, 5) = "1VALO" Then
                         idx = 1
-                    ElseIf Strings.Left(LastDe, 5) = "1Caja" Then
+                    ElseIf Strings.Left(LastDe, 5) = "1CAJA" Then
                         idx = 2
                     ElseIf Strings.Left(LastDe, 5) = "1T. D" Then
                         idx = 3
                     ElseIf Strings.Left(LastDe, 5) = "1T. C" Then
                         idx = 4
-                    ElseIf Strings.Left(LastDe, 5) = "1Cheq" Then
+                    ElseIf Strings.Left(LastDe, 5) = "1CHEQ" Then
                         idx = 5
                     End If
                     ' idx 1..5 maps to the same source numbers as Esnumero on insert: Valores 0,
-                    ' Caja 1, T. Débito 2, T. Crédito 3, Cheques 4.
+                    ' Caja 1, T. Débito 2, T. Crédito 3, Cheques 4. The source moved opposite to
+                    ' the bank, with the sign kept in antes: the old amount is undone first, then
+                    ' the new amount moves with mesig, opposite to the new bank sign.
+                    If idx > 0 Then AfectarOrigenesefectivo(idx - 1, If(antes = "-", "+", "-"), CDbl(txtmontobs.Tag), lblmonecheck.Text, histodelo)
+                    Dim mesig As String = If(signum = "-", "+", "-")
                     If idx = 1 Then
-                        AfectarOrigenesefectivo(0, antes, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
+                        AfectarOrigenesefectivo(0, mesig, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
                     ElseIf idx = 2 Then
-                        AfectarOrigenesefectivo(1, antes, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
+                        AfectarOrigenesefectivo(1, mesig, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
                     ElseIf idx = 3 Then
-                        AfectarOrigenesefectivo(2, antes, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
+                        AfectarOrigenesefectivo(2, mesig, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
                     ElseIf idx = 4 Then
-                        AfectarOrigenesefectivo(3, antes, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
+                        AfectarOrigenesefectivo(3, mesig, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
                     ElseIf idx = 5 Then
-                        AfectarOrigenesefectivo(4, antes, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
+                        AfectarOrigenesefectivo(4, mesig, CDbl(txtmontobs.Text), lblmonecheck.Text, histodelo)
                     End If
                 End If
             End If
@@ -233,7 +237,7 @@ Partial Public Class Bancos
             ElseIf emoneda = Mone2.ToString Then
                 HVal(8) = emonto
             End If
-        ElseIf ilo = 2 Then
+        ElseIf ilo = 3 Then
             If emoneda = Mone.ToString Then
                 HVal(9) = emonto
             ElseIf emoneda = Mone1.ToString Then
@@ -241,7 +245,7 @@ Partial Public Class Bancos
             ElseIf emoneda = Mone2.ToString Then
                 HVal(11) = emonto
             End If
-        ElseIf ilo = 2 Then
+        ElseIf ilo = 4 Then
             HVal(12) = emonto
         Else
             If emoneda = Mone.ToString Then
