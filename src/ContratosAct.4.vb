@@ -278,6 +278,8 @@ Partial Public Class ContratosAct
                 End If
             End If
         Next
+        ' Like the early returns with no active contract, False also means no debt was charged.
+        Return reali > 0
     End Function
 #End Region
 
